@@ -1,0 +1,4 @@
+Partial Class FRM09_RAPOR
+    Inherits System.Windows.Forms.Form
+
+End Class
