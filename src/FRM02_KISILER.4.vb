@@ -272,7 +272,7 @@ Partial Public Class FRM02_KISILER
     End Sub
     Private Sub EgitimBilgileriTemizle()
         dtpEGITIM1.Value = FormatDateTime("01.01.1900", DateFormat.ShortDate)
-        dtpEGITIM1.Value = FormatDateTime("01.01.1900", DateFormat.ShortDate)
+        dtpEGITIM2.Value = FormatDateTime("01.01.1900", DateFormat.ShortDate)
         txtEGITIM1.Text = ""
         txtEGITIM2.Text = ""
         dgEGITIM1.DataSource = Nothing

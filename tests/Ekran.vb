@@ -12,6 +12,7 @@ Public Module Ekran
     Private tasiyici As Control
     Private ReadOnly cevaplar As New Queue(Of Object)
     Public ReadOnly Mesajlar As New List(Of String)
+    Private ReadOnly acilis As New Dictionary(Of Form, Date)
 
     Private Sub Baslat()
         If tasiyici IsNot Nothing Then Return
@@ -60,7 +61,11 @@ Public Module Ekran
 
     ''' <summary>A fresh database from the program's schema, and a clean record of messages.</summary>
     Public Sub YeniVeritabani()
-        Dim dosya As String = IO.Path.Combine(IO.Path.GetTempPath(), "ixriza-test.accdb")
+        ' The program's folders (C:\IXRIZA\...) are file names in the working directory here.
+        Dim klasor As String = IO.Path.Combine(IO.Path.GetTempPath(), "ixriza-test")
+        IO.Directory.CreateDirectory(klasor)
+        IO.Directory.SetCurrentDirectory(klasor)
+        Dim dosya As String = IO.Path.Combine(klasor, "IXRIZA.accdb")
         IO.File.Delete(dosya)
         modBAGLAN.Baglanti = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & dosya
         Mesajlar.Clear()
@@ -106,6 +111,16 @@ Public Module Ekran
         form.GetType().GetMethod(ad, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(form, {form, If(e, EventArgs.Empty)})
     End Sub
 
+    ''' <summary>Clicks a button as a user does: its tab page brought to the front first.</summary>
+    Public Sub Tikla(dugme As Button)
+        Dim ust As Control = dugme.Parent
+        While ust IsNot Nothing
+            If TypeOf ust Is TabPage Then CType(ust.Parent, TabControl).SelectedTab = CType(ust, TabPage)
+            ust = ust.Parent
+        End While
+        dugme.PerformClick()
+    End Sub
+
     Private Sub Yanitla(sender As Object, e As EventArgs)
         For Each pencere As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not pencere.Modal Then Continue For
@@ -113,13 +128,24 @@ Public Module Ekran
             If metin IsNot Nothing Then
                 Mesajlar.Add(CStr(metin.GetValue(pencere)))
                 pencere.DialogResult = If(cevaplar.Count > 0 AndAlso TypeOf cevaplar.Peek() Is DialogResult, CType(cevaplar.Dequeue(), DialogResult), DialogResult.OK)
-            Else
-                Dim kutu As TextBox = pencere.Controls.OfType(Of TextBox)().FirstOrDefault()
-                If kutu Is Nothing Then Continue For
+            ElseIf pencere.Controls.OfType(Of TextBox)().Any() Then
                 Mesajlar.Add(pencere.Controls.OfType(Of Label)().First().Text)
                 If cevaplar.Count > 0 AndAlso TypeOf cevaplar.Peek() Is String Then
-                    kutu.Text = CStr(cevaplar.Dequeue())
+                    pencere.Controls.OfType(Of TextBox)().First().Text = CStr(cevaplar.Dequeue())
                     pencere.DialogResult = DialogResult.OK
+                Else
+                    pencere.DialogResult = DialogResult.Cancel
+                End If
+            ElseIf pencere.AcceptButton IsNot Nothing Then
+                ' A file dialog: the file name typed into its name box, then Open.
+                ' Mono's file view makes its thumbnails first; an answer before that deadlocks it.
+                If Not acilis.ContainsKey(pencere) Then acilis(pencere) = Now
+                If Now < acilis(pencere).AddSeconds(2) Then Continue For
+                Dim ad As ComboBox = pencere.Controls.OfType(Of ComboBox)().Last(Function(k) k.GetType() Is GetType(ComboBox))
+                If cevaplar.Count > 0 AndAlso TypeOf cevaplar.Peek() Is String Then
+                    ad.Text = CStr(cevaplar.Dequeue())
+                    ' Clicked after this tick, so that a window it opens is answered too.
+                    pencere.BeginInvoke(New Action(AddressOf pencere.AcceptButton.PerformClick))
                 Else
                     pencere.DialogResult = DialogResult.Cancel
                 End If
