@@ -39,6 +39,18 @@ Public Class FRM01_AYAR
             Exit Sub
         End If
 
+        'ÇALIŞMA SÜRESİ VE HAKEDİLEN GÜN KAYDEDİLİR, TABLO YENİDEN LİSTELENİR ...
+        VeritabaninaBaglan()
+
+        Dim vt_kaydet As New OleDb.OleDbCommand("INSERT INTO tbl01YILLIKIZINHAK (CALISMA_SURESI, HAKEDILEN_GUN) VALUES (?, ?)", con)
+        vt_kaydet.Parameters.AddWithValue("@CALISMA_SURESI", ComboBox1.Text)
+        vt_kaydet.Parameters.AddWithValue("@HAKEDILEN_GUN", TextBox3.Text)
+        con.Open()
+        vt_kaydet.ExecuteNonQuery()
+        vt_kaydet = Nothing
+        con.Close()
+
+        YillikIzınYukle()
     End Sub
 #End Region
 

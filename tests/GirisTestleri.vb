@@ -31,8 +31,10 @@ Public Class GirisTestleri
 
     ' The built program, started as a user starts it: the login is typed in, the main window
     ' checks its expiry date, shows its message and ends the program.
-    <Fact>
-    Public Sub GirisAnaPencerenin_SonKullanmaMesajiylaProgramiBitirir()
+    <Theory>
+    <InlineData("Admin", "admin")>
+    <InlineData("Demo", "")>
+    Public Sub GirisAnaPencerenin_SonKullanmaMesajiylaProgramiBitirir(kullanici As String, sifre As String)
         Dim klasor As String = Path.Combine(Path.GetTempPath(), "ixriza-program")
         Directory.CreateDirectory(klasor)
         Dim program As String = Path.Combine(klasor, "IXRIZA.exe")
@@ -43,9 +45,9 @@ Public Class GirisTestleri
             Try
                 Assert.True(Bekle(Function() Xdotool("search", "--name", """^IXRIZA - Giri""") <> ""), "giriş penceresi açılmadı")
                 Threading.Thread.Sleep(1000)
-                Xdotool("type", "--delay", "50", "Admin")
+                Xdotool("type", "--delay", "50", kullanici)
                 Xdotool("key", "Tab")
-                Xdotool("type", "--delay", "50", "admin")
+                If sifre <> "" Then Xdotool("type", "--delay", "50", sifre)
                 Xdotool("key", "Return")
                 Assert.True(Bekle(Function() Xdotool("search", "--name", """^Bir hata olu""") <> ""), "son kullanma mesajı görülmedi")
                 Xdotool("key", "Return")
@@ -61,11 +63,12 @@ Public Class GirisTestleri
         Calistir(Sub()
                      Dim giris = IXRIZA.My.MyProject.Forms.FRM00_LOGIN
                      giris.Show()
+                     giris.cmdGIRIS.PerformClick()
                      giris.txtKULLANICI.Text = "Admin"
                      giris.txtSIFRE.Text = "yanlis"
                      giris.cmdGIRIS.PerformClick()
                  End Sub)
-        Assert.Equal({"Kullanıcı adı veya şifre hatalı!"}, Mesajlar)
+        Assert.Equal({"Kullanıcı adı boş olamaz!", "Kullanıcı adı veya şifre hatalı!"}, Mesajlar)
         Assert.True(Al(Function() IXRIZA.My.MyProject.Forms.FRM00_LOGIN.Visible))
         Assert.False(Al(Function() Application.OpenForms.OfType(Of FRM00).Any()))
     End Sub
