@@ -68,8 +68,8 @@ Namespace Global.Microsoft.Office.Interop.Excel
 
     Public Class Worksheet
         Friend ReadOnly Uygulama As Application
-        Public ReadOnly Pencere As New Form
-        Public ReadOnly Izgara As New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False, .ReadOnly = True}
+        Friend ReadOnly Pencere As New Form
+        Friend ReadOnly Izgara As New DataGridView With {.Dock = DockStyle.Fill, .AllowUserToAddRows = False, .ReadOnly = True}
 
         Friend Sub New(application As Application, ad As String)
             Uygulama = application
@@ -92,11 +92,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
                 Return New Range(Me, CInt(Split(CStr(Index), ":")(0)), 1, True)
             End Get
         End Property
-
-        Friend Function Oku(satir As Integer, sutun As Integer) As Object
-            If satir > Izgara.RowCount OrElse sutun > Izgara.ColumnCount Then Return Nothing
-            Return Izgara(sutun - 1, satir - 1).Value
-        End Function
 
         Friend Sub Yaz(satir As Integer, sutun As Integer, deger As Object)
             While Izgara.ColumnCount < sutun
@@ -135,10 +130,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        Public Property Value As Object
-            Get
-                Return sayfa.Oku(satir, sutun)
-            End Get
+        Public WriteOnly Property Value As Object
             Set(value As Object)
                 sayfa.Yaz(satir, sutun, value)
             End Set
