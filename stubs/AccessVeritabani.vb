@@ -94,11 +94,16 @@ Friend Module AccessVeritabani
         Return sql.TrimStart().StartsWith("SELECT", StringComparison.OrdinalIgnoreCase)
     End Function
 
+    ' Whether the text is a date in the stored form.
+    Friend Function SaklananTarih(metin As String, ByRef tarih As Date) As Boolean
+        Return Date.TryParseExact(metin, TarihBicimi, CultureInfo.InvariantCulture, DateTimeStyles.None, tarih)
+    End Function
+
     ' A stored value as a date: the stored form, a date in the current culture, or a day number.
     Friend Function TarihOlarak(deger As Object) As Date
         If TypeOf deger Is Double OrElse TypeOf deger Is Long Then Return Date.FromOADate(CDbl(deger))
         Dim tarih As Date
-        If Date.TryParseExact(CStr(deger), {TarihBicimi, "yyyy-MM-dd"}, CultureInfo.InvariantCulture, DateTimeStyles.None, tarih) Then Return tarih
+        If SaklananTarih(CStr(deger), tarih) Then Return tarih
         Return CDate(CStr(deger))
     End Function
 
@@ -113,7 +118,7 @@ Friend Class AccessCDbl
         If deger Is Nothing OrElse IsDBNull(deger) Then Return DBNull.Value
         If TypeOf deger Is Double OrElse TypeOf deger Is Long Then Return CDbl(deger)
         Dim tarih As Date
-        If Date.TryParseExact(CStr(deger), AccessVeritabani.TarihBicimi, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, tarih) Then Return tarih.ToOADate()
+        If AccessVeritabani.SaklananTarih(CStr(deger), tarih) Then Return tarih.ToOADate()
         Return CDbl(CStr(deger))
     End Function
 End Class
