@@ -123,7 +123,7 @@ Public Class FRM00
         End
     End Sub
     Private Sub menuOTOCOMBOLAR_Click(sender As Object, e As EventArgs) Handles menuOTOCOMBOLAR.Click
-        If yetkiayargor = "Hayır" Then
+        If yetkiotoalangor = "Hayır" Then
             MsgBox("Yetkiniz yok!", vbExclamation, "İşlem yapılamaz!")
             Exit Sub
         End If

@@ -279,6 +279,8 @@ Partial Public Class FRM02_KISILER
         dgEGITIM2.DataSource = Nothing
         cbDURUM1.Text = ""
         cbDURUM2.Text = ""
+        txtID_EGIT1.Text = ""
+        txtID_EGIT2.Text = ""
     End Sub
     Private Sub EgitimBilgileriGetir()
         If txtID_USER.Text = "" Then

@@ -45,7 +45,7 @@ Public Class AnaPencereTestleri
 
     <Fact>
     Public Sub YetkisizMenulerReddedilir()
-        Sorgu("UPDATE tbl99YETKI SET PERSONELGOR='Hayır', ENVANTERGOR='Hayır', AYARGOR='Hayır', AYARKULLANICIGOR='Hayır' WHERE KULLANICI='Admin'")
+        Sorgu("UPDATE tbl99YETKI SET PERSONELGOR='Hayır', ENVANTERGOR='Hayır', AYARGOR='Hayır', AYAROTOALANGOR='Hayır', AYARKULLANICIGOR='Hayır' WHERE KULLANICI='Admin'")
         Oturum("Admin")
         Calistir(Sub()
                      Ana().menuKISILER.PerformClick()
@@ -55,6 +55,12 @@ Public Class AnaPencereTestleri
                  End Sub)
         Assert.Equal(Enumerable.Repeat("Yetkiniz yok!", 4), Mesajlar)
         Assert.Equal(0, Al(Function() Application.OpenForms.Count))
+        ' The pick lists follow their own permission, not the settings one.
+        Sorgu("UPDATE tbl99YETKI SET AYAROTOALANGOR='Evet' WHERE KULLANICI='Admin'")
+        Oturum("Admin")
+        Calistir(Sub() Ana().menuOTOCOMBOLAR.PerformClick())
+        Assert.True(Acik(Of FRM00_ALANAYAR)())
+        Assert.Equal(4, Mesajlar.Count)
     End Sub
 
     <Fact>

@@ -235,6 +235,17 @@ Public Class KisilerTestleri
         Calistir(Sub() Tikla(Form().cmdEGITIMSIL2))
         Assert.Equal(2L, Deger("SELECT COUNT(*) FROM tbl03EGITIM"))
         Assert.Equal(0L, Deger("SELECT COUNT(*) FROM tbl03EGITIM WHERE EGITIM_ADI='Yangın'"))
+        ' A training picked for one person is not deleted once another person is loaded.
+        Calistir(Sub()
+                     Tikla(Form().cmdEGITIMGOSTER)
+                     Form().dgEGITIM1.CurrentCell = Form().dgEGITIM1(3, 0)
+                     Olay(Form(), "dgEGITIM1_DoubleClick")
+                 End Sub)
+        KisiEkle("222", "Mehmet Kaya")
+        Yukle("Mehmet")
+        Calistir(Sub() Tikla(Form().cmdEGITIMSIL1))
+        Assert.Equal("Silinecek kayıt seçilmedi!", Mesajlar.Last())
+        Assert.Equal(2L, Deger("SELECT COUNT(*) FROM tbl03EGITIM"))
     End Sub
 
     ' After a clear, both training dates go back to 01.01.1900, the second as well as the first.
