@@ -38,32 +38,8 @@ Friend Module AccessVeritabani
     ''' <summary>Access SQL to SQLite: DELETE * FROM, and date literals in the stored form.</summary>
     Friend Function Cevir(sql As String) As String
         sql = Regex.Replace(sql, "^\s*DELETE\s+\*\s+FROM\b", "DELETE FROM", Kural)
-        Dim sonuc As New StringBuilder()
-        Dim i As Integer = 0
-        While i < sql.Length
-            If sql(i) <> "'"c Then
-                sonuc.Append(sql(i))
-                i += 1
-                Continue While
-            End If
-            Dim j As Integer = i + 1
-            Dim metin As New StringBuilder()
-            While j < sql.Length
-                If sql(j) = "'"c Then
-                    If j + 1 < sql.Length AndAlso sql(j + 1) = "'"c Then
-                        metin.Append("'"c)
-                        j += 2
-                        Continue While
-                    End If
-                    Exit While
-                End If
-                metin.Append(sql(j))
-                j += 1
-            End While
-            sonuc.Append("'").Append(CStr(Deger(metin.ToString())).Replace("'", "''")).Append("'")
-            i = j + 1
-        End While
-        Return sonuc.ToString()
+        ' Each quoted literal ('' inside it is one quote), as stored.
+        Return Regex.Replace(sql, "'((?:[^']|'')*)'", Function(m) "'" & CStr(Deger(m.Groups(1).Value.Replace("''", "'"))).Replace("'", "''") & "'")
     End Function
 
     ''' <summary>A value as stored: a date, or text that is a date in the current culture, in
