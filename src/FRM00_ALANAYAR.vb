@@ -141,6 +141,7 @@ Public Class FRM00_ALANAYAR
             If MsgBox("Seçili kaydı değiştirmek istediğinize emin misiniz?", vbYesNo + vbQuestion, lstSTATU.Text & " isimli kayıt seçili!") = vbNo Then Exit Sub
 
             BAGLAN()
+            On Error GoTo hata1
             Dim degistir As Object
             ' The WHERE matches the old list text, so every row holding that text is renamed at
             ' once.
@@ -199,6 +200,7 @@ hemenson:
             If MsgBox("Seçili kaydı değiştirmek istediğinize emin misiniz?", vbYesNo + vbQuestion, lstKATEGORI.Text & " isimli kayıt seçili!") = vbNo Then Exit Sub
 
             BAGLAN()
+            On Error GoTo hata1
             Dim degistir As Object
             degistir = "UPDATE tbl00SECKATEGORI SET KATEGORI='" & Replace(txtKATEGORI.Text, "'", "''") & _
                        "' WHERE KATEGORI='" & Replace(lstKATEGORI.Text, "'", "''") & "'"
@@ -250,6 +252,7 @@ hemenson:
             If MsgBox("Seçili kaydı değiştirmek istediğinize emin misiniz?", vbYesNo + vbQuestion, lstALTKATEGORI.Text & " isimli kayıt seçili!") = vbNo Then Exit Sub
 
             BAGLAN()
+            On Error GoTo hata1
             Dim degistir As Object
             degistir = "UPDATE tbl00SECALTKAT SET ALTKATEGORI='" & Replace(txtALTKATEGORI.Text, "'", "''") & _
                        "' WHERE ALTKATEGORI='" & Replace(lstALTKATEGORI.Text, "'", "''") & "'"
@@ -306,6 +309,7 @@ hemenson:
         If MsgBox(lstSTATU.Text & " isimli kaydı silmek istediğinize emin misiniz?", vbYesNo + vbQuestion, "Kayıt silinecek!") = vbNo Then Exit Sub
         'kayıt silme başlangıç
         BAGLAN()
+        On Error GoTo hata1
         Dim sil As Object
         ' The DELETE * form is Access SQL. Every row holding this text is removed, not only the
         ' selected one.
@@ -323,6 +327,13 @@ hemenson:
         On Error Resume Next
         con.Close()
         MsgBox("Kayıt silindi.", vbInformation, "İşlem tamam.")
+        Exit Sub
+
+hata1:
+        MsgBox(Err.Description, vbExclamation, "Hata:" & Err.Number & " - Statü silme sorunu oluştu:")
+        On Error Resume Next
+        rs.close()
+        cn.close()
 
     End Sub
 
@@ -340,6 +351,7 @@ hemenson:
         If MsgBox(lstKATEGORI.Text & " isimli kaydı silmek istediğinize emin misiniz?", vbYesNo + vbQuestion, "Kayıt silinecek!") = vbNo Then Exit Sub
         'kayıt silme başlangıç
         BAGLAN()
+        On Error GoTo hata1
         Dim sil As Object
         sil = "DELETE * FROM tbl00SECKATEGORI WHERE KATEGORI='" & Replace(lstKATEGORI.Text, "'", "''") & "'"
         rs.Open(sil, cn)
@@ -355,6 +367,13 @@ hemenson:
         On Error Resume Next
         con.Close()
         MsgBox("Kayıt silindi.", vbInformation, "İşlem tamam.")
+        Exit Sub
+
+hata1:
+        MsgBox(Err.Description, vbExclamation, "Hata:" & Err.Number & " - Kategori silme sorunu oluştu:")
+        On Error Resume Next
+        rs.close()
+        cn.close()
     End Sub
 
     Private Sub SilALTKAT_Click(sender As Object, e As EventArgs) Handles SilALTKAT.Click
@@ -371,6 +390,7 @@ hemenson:
         If MsgBox(lstALTKATEGORI.Text & " isimli kaydı silmek istediğinize emin misiniz?", vbYesNo + vbQuestion, "Kayıt silinecek!") = vbNo Then Exit Sub
         'kayıt silme başlangıç
         BAGLAN()
+        On Error GoTo hata1
         Dim sil As Object
         sil = "DELETE * FROM tbl00SECALTKAT WHERE ALTKATEGORI='" & Replace(lstALTKATEGORI.Text, "'", "''") & "'"
         rs.Open(sil, cn)
@@ -385,5 +405,12 @@ hemenson:
         On Error Resume Next
         con.Close()
         MsgBox("Kayıt silindi.", vbInformation, "İşlem tamam.")
+        Exit Sub
+
+hata1:
+        MsgBox(Err.Description, vbExclamation, "Hata:" & Err.Number & " - Kategori silme sorunu oluştu:")
+        On Error Resume Next
+        rs.close()
+        cn.close()
     End Sub
 End Class

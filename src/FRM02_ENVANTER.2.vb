@@ -118,7 +118,7 @@ Partial Public Class FRM02_ENVANTER
         GARANTISONTARIH = FormatDateTime(dtpGARANTI.Value, DateFormat.ShortDate)
         TESTARIH = FormatDateTime(dtpTESLIM.Value, DateFormat.ShortDate)
         SONKULLANMA = FormatDateTime(dtpSONKULLANMA.Value, DateFormat.ShortDate)
-        If cbZIMMETTUR.Text = "Son kullanma tarihli" Then SONKULLANMA = FormatDateTime(dtpSONKULLANMA.Value, DateFormat.ShortDate) Else SONKULLANMA = "#01/01/9999#"
+        If cbZIMMETTUR.Text = "Son kullanma tarihli" Then SONKULLANMA = FormatDateTime(dtpSONKULLANMA.Value, DateFormat.ShortDate) Else SONKULLANMA = #01/01/9999#
         If cbZIMMETTUR.Text = "Son kullanma tarihli" Then
             If dtpSONKULLANMA.Value < dtpTESLIM.Value Then MsgBox("Son kullanma tarihi, teslim tarihinden küçük olamaz!", vbExclamation, "Dikkat! İşlem yapılmayacak!") : Exit Sub
         End If
@@ -182,7 +182,7 @@ Partial Public Class FRM02_ENVANTER
             & "','" & Replace(cbURUNTANIM.Text, "'", "''") _
             & "','" & Replace(txtACIKLAMA.Text, "'", "`") _
             & "','" & Replace(txtRESIMLINKI.Text, "'", "''") _
-            & "'," & lblKISIID.Text _
+            & "'," & IIf(lblKISIID.Text = "", "Null", lblKISIID.Text) _
             & ",'" & Replace(cbPERS_ADI.Text, "'", "''") _
             & "','" & Replace(txtPERS_TC.Text, "'", "''") _
             & "','" & TESTARIH _
@@ -226,7 +226,7 @@ hatavar:
             & "VALUES ('" & Replace(cbBARKOD.Text, "'", "''") _
             & "','" & Replace(cbSERINO.Text, "'", "''") _
             & "','" & Replace(cbURUNTANIM.Text, "'", "''") _
-            & "'," & lblKISIID.Text _
+            & "'," & IIf(lblKISIID.Text = "", "Null", lblKISIID.Text) _
             & ",'" & Replace(cbPERS_ADI.Text, "'", "''") _
             & "','" & Replace(txtPERS_TC.Text, "'", "''") _
             & "','" & FormatDateTime(dtpTESLIM.Value, DateFormat.ShortDate) _

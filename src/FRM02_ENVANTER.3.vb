@@ -15,14 +15,13 @@ Partial Public Class FRM02_ENVANTER
 
             Try
                 ' The stream is opened only to confirm the file is readable. It is closed in
-                ' Finally, and only the file name is kept.
+                ' Finally, and the file's full path is kept.
                 fs = op.OpenFile
                 If fs IsNot Nothing Then
                     ' The preview is cleared here and reloaded by the txtRESIMLINKI TextChanged
-                    ' handler. That handler resolves the stored file name against _FOTO_ENV, not
-                    ' against the folder it was picked from.
+                    ' handler, which resolves a bare file name against _FOTO_ENV.
                     Me.PictureBox1.Image = Nothing
-                    Me.txtRESIMLINKI.Text = System.IO.Path.GetFileName(op.FileName)
+                    Me.txtRESIMLINKI.Text = op.FileName
                 End If
             Catch Ex As Exception
                 MessageBox.Show("Seçilen dosya yüklenemedi. Hata: " & Ex.Message)
@@ -38,8 +37,9 @@ Partial Public Class FRM02_ENVANTER
         On Error Resume Next
         ' Clearing before loading means a missing or unreadable file leaves the box empty instead
         ' of showing the old image.
+        If Me.PictureBox1.Image IsNot Nothing Then Me.PictureBox1.Image.Dispose()
         Me.PictureBox1.Image = Nothing
-        Me.PictureBox1.Image = Image.FromFile("C:\IXRIZA\_FOTO_ENV\" + Me.txtRESIMLINKI.Text)
+        Me.PictureBox1.Image = Image.FromFile(If(System.IO.Path.IsPathRooted(Me.txtRESIMLINKI.Text), Me.txtRESIMLINKI.Text, "C:\IXRIZA\_FOTO_ENV\" + Me.txtRESIMLINKI.Text))
     End Sub
 
     Private Sub cmdSECFATURA_Click(sender As Object, e As EventArgs) Handles cmdSECFATURA.Click
@@ -56,7 +56,7 @@ Partial Public Class FRM02_ENVANTER
             Try
                 fs = op.OpenFile
                 If fs IsNot Nothing Then
-                    Me.txtFATURALINKI.Text = System.IO.Path.GetFileName(op.FileName)
+                    Me.txtFATURALINKI.Text = op.FileName
                 End If
             Catch Ex As Exception
                 MessageBox.Show("Seçilen dosya yüklenemedi. Hata: " & Ex.Message)

@@ -49,9 +49,8 @@ Partial Public Class FRM02_ENVANTER
         ' typed.
         cmdDEGISTIR.Parameters.AddWithValue("@ACIKLAMA", Replace(txtACIKLAMA.Text, "'", "`"))
         cmdDEGISTIR.Parameters.AddWithValue("@GORSEL_LINKI", txtRESIMLINKI.Text)
-        ' CDbl fails on an empty or non-numeric label. Because On Error is already set, that error
-        ' is shown through hata and nothing is written.
-        cmdDEGISTIR.Parameters.AddWithValue("@KISI_ID", CDbl(lblKISIID.Text))
+        ' An empty label, a name that is no personnel record, is stored as Null.
+        cmdDEGISTIR.Parameters.AddWithValue("@KISI_ID", IIf(lblKISIID.Text = "", DBNull.Value, Val(lblKISIID.Text)))
         cmdDEGISTIR.Parameters.AddWithValue("@ADI", cbPERS_ADI.Text)
         cmdDEGISTIR.Parameters.AddWithValue("@TC_NO", txtPERS_TC.Text)
         cmdDEGISTIR.Parameters.AddWithValue("@TESLIM_TARIHI", CStr(VALteslimtarihi))
@@ -166,8 +165,8 @@ tamam:
             Exit Sub
         End If
         Dim sPATH
-        ' The invoice link is taken as a file name under this fixed folder.
-        sPATH = "C:\IXRIZA\_FATURALAR\" & txtFATURALINKI.Text
+        ' The invoice link is a full path, or a file name under this fixed folder.
+        sPATH = If(Path.IsPathRooted(txtFATURALINKI.Text), txtFATURALINKI.Text, "C:\IXRIZA\_FATURALAR\" & txtFATURALINKI.Text)
 
         If File.Exists(sPATH) Then
             ' Opens the file with whatever program Windows has associated with its type.
@@ -274,10 +273,10 @@ tamam:
             MsgBox("İşlem iptal edildi.", vbExclamation, "İşlem iptal edildi.")
             Exit Sub
         End If
-        ' Assigning the text to an Integer rounds fractions, so 2.5 becomes 2. A negative number
-        ' passes the checks below, runs the loop zero times and still reports success.
+        ' Assigning the text to an Integer rounds fractions, so 2.5 becomes 2. Zero or a negative
+        ' number cancels.
         indDEGER = sDEGER
-        If indDEGER = 0 Then
+        If indDEGER <= 0 Then
             MsgBox("İşlem iptal edildi.", vbExclamation, "İşlem iptal edildi.")
             Exit Sub
         End If
@@ -294,7 +293,7 @@ tamam:
 
         Dim Sayac As Integer
         Dim sSQL As String
-        ' Errors in the first INSERT jump to hata.
+        ' Errors in any INSERT jump to hata.
         On Error GoTo hata
         VeritabaninaBaglan()
         ' One connection stays open for all inserts and is closed after the loop or in hata.
@@ -365,6 +364,7 @@ tamam:
             cmdCOGALT.ExecuteNonQuery()
             On Error Resume Next
             cmdCOGALT.Dispose()
+            On Error GoTo hata
         Next
         On Error Resume Next
         con.Close()

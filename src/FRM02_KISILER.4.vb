@@ -35,7 +35,7 @@ Partial Public Class FRM02_KISILER
         ' The old image is removed first, so a missing or empty file name leaves the box empty
         ' instead of showing the previous photo.
         Me.PicPERSONEL.Image = Nothing
-        Me.PicPERSONEL.Image = Image.FromFile("C:\IXRIZA\_FOTO_PERS\" & txtPERS_RESIM.Text)
+        Me.PicPERSONEL.Image = Image.FromFile(If(System.IO.Path.IsPathRooted(txtPERS_RESIM.Text), txtPERS_RESIM.Text, "C:\IXRIZA\_FOTO_PERS\" & txtPERS_RESIM.Text))
     End Sub
 
     Private Sub cmdRESIMBUL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRESIMBUL.Click
@@ -54,10 +54,9 @@ Partial Public Class FRM02_KISILER
                 myStream = openFileDialog1.OpenFile()
                 If (myStream IsNot Nothing) Then
                     Me.PicPERSONEL.Image = Nothing
-                    ' Only the file name is kept. The TextChanged handler loads the picture from
-                    ' C:\IXRIZA\_FOTO_PERS\, so a file picked from another folder shows only if
-                    ' a file of that name exists there.
-                    txtPERS_RESIM.Text = System.IO.Path.GetFileName(openFileDialog1.FileName)
+                    ' The full path is kept. The TextChanged handler loads a bare file name, as
+                    ' older records hold, from C:\IXRIZA\_FOTO_PERS\.
+                    txtPERS_RESIM.Text = openFileDialog1.FileName
                 End If
             Catch Ex As Exception
                 MessageBox.Show("Seçilen dosya yüklenemedi. Hata: " & Ex.Message)
@@ -132,6 +131,7 @@ Partial Public Class FRM02_KISILER
         End If
 2222:
         If MsgBox(cbPERS_ADI.Text & " isimli kişiyi silmek istediğinize emin misiniz?", MsgBoxStyle.Question + vbYesNo, "Kayıt silinecek!") = vbNo Then
+            rs.Close() : cn.Close()
             Exit Sub
         End If
         BAGLAN()
@@ -239,7 +239,7 @@ Partial Public Class FRM02_KISILER
         txtEVADRES.Text = dgPERSONEL.Item(18, i).Value
         txtNOT1.Text = dgPERSONEL.Item(19, i).Value
         txtPERS_RESIM.Text = dgPERSONEL.Item(21, i).Value
-        Me.PicPERSONEL.Image = Image.FromFile("C:\IXRIZA\_FOTO_PERS\" & dgPERSONEL.Item(21, i).Value)
+        Me.PicPERSONEL.Image = Image.FromFile(If(System.IO.Path.IsPathRooted(dgPERSONEL.Item(21, i).Value), dgPERSONEL.Item(21, i).Value, "C:\IXRIZA\_FOTO_PERS\" & dgPERSONEL.Item(21, i).Value))
         cbPERS_DURUM.Text = dgPERSONEL.Item(22, i).Value
         cbEGITIM.Text = dgPERSONEL.Item(23, i).Value
         txtOKUL.Text = dgPERSONEL.Item(24, i).Value

@@ -45,12 +45,12 @@ Partial Public Class FRM02_KISILER
                 .Cells.EntireColumn.AutoFit()
                 .Cells(1, 1).Select()
             End With
+            MsgBox("Bilgiler Excel'e aktarıldı.", MsgBoxStyle.Information, "İşlem tamam.")
         Catch ex As Exception
             MsgBox("Export Excel Error " & ex.Message)
         Finally
             Cursor.Current = Cursors.Default
             xlApp = Nothing
-            MsgBox("Bilgiler Excel'e aktarıldı.", MsgBoxStyle.Information, "İşlem tamam.")
         End Try
     End Sub
     Private Sub cmdGECMISZIMMET_Click(sender As Object, e As EventArgs) Handles cmdGECMISZIMMET.Click
@@ -91,8 +91,7 @@ Partial Public Class FRM02_KISILER
         Dim xlWorkbook As Excel.Workbook
         Dim xlWorksheet As Excel.Worksheet
         Dim cols, i As Object
-        ' CDbl raises an error on an empty or non-numeric ID before any connection is opened, and
-        ' this method has no handler.
+        If txtID_USER.Text = "" Then MsgBox("Kişi seçilmediği için işlem yapılamaz!", MsgBoxStyle.Exclamation, "İşlem yapılamaz!") : Exit Sub
         Dim SQL As Object = "SELECT * FROM tbl02ASSET where KISI_ID=" & CDbl(txtID_USER.Text)
         BAGLAN()
         ' 1 is the ADO keyset cursor type.
@@ -132,6 +131,7 @@ Partial Public Class FRM02_KISILER
         Dim cols, i, SQL As Object
         Dim DevamSQL As Object = ""
         Dim j As Object
+        If dgPERSONEL.RowCount = 0 Then MsgBox("Excel'e atılacak bilgi sorgulanmamış!", MsgBoxStyle.Exclamation, "Excel'e atılamadı") : Exit Sub
         For j = 0 To dgPERSONEL.RowCount - 1
             SQL = "SELECT * FROM tbl02ASSET where KISI_ID=" & CDbl(dgPERSONEL(0, j).Value)
             DevamSQL = DevamSQL & " UNION " & SQL

@@ -43,6 +43,7 @@ sil:
     End Sub
 
     Private Sub dgEGITIM1_DoubleClick(sender As Object, e As EventArgs) Handles dgEGITIM1.DoubleClick
+        If dgEGITIM1.CurrentRow Is Nothing Then Exit Sub
         txtID_EGIT1.Text = ""
         dtpEGITIM1.Value = "01.01.1900"
         txtEGITIM1.Text = ""
@@ -62,6 +63,7 @@ sil:
     End Sub
 
     Private Sub dgEGITIM2_DoubleClick(sender As Object, e As EventArgs) Handles dgEGITIM2.DoubleClick
+        If dgEGITIM2.CurrentRow Is Nothing Then Exit Sub
         txtID_EGIT2.Text = ""
         dtpEGITIM2.Value = "01.01.1900"
         txtEGITIM2.Text = ""
@@ -115,6 +117,7 @@ sil:
         vbQuestion + vbYesNo, "Kayıt silinecek!") = vbNo Then Exit Sub
 
         BAGLAN()
+        On Error GoTo hata
 
         Dim sqll As Object
         sqll = "DELETE * FROM tbl03EGITIM WHERE ID=" & CDbl(txtID_EGIT1.Text) & ""
@@ -129,6 +132,13 @@ sil:
         MsgBox("Eğitim bilgisi silindi.", vbInformation + vbOKOnly + vbDefaultButton1, "İşlem tamam.")
 
         EgitimBilgileriTemizle()
+        Exit Sub
+
+hata:
+        MsgBox(Err.Description, vbExclamation + vbOKOnly + vbDefaultButton1, "Hata:" & Err.Number & " - Eğitim bilgisi silme sorunu oluştu:")
+        On Error Resume Next
+        rs.close()
+        cn.close()
 
     End Sub
 
@@ -139,6 +149,7 @@ sil:
         vbQuestion + vbYesNo, "Kayıt silinecek!") = vbNo Then Exit Sub
 
         BAGLAN()
+        On Error GoTo hata
 
         Dim sqll As Object
         sqll = "DELETE * FROM tbl03EGITIM WHERE ID=" & CDbl(txtID_EGIT2.Text) & ""
@@ -153,6 +164,13 @@ sil:
         MsgBox("Eğitim bilgisi silindi.", vbInformation + vbOKOnly + vbDefaultButton1, "İşlem tamam.")
 
         EgitimBilgileriTemizle()
+        Exit Sub
+
+hata:
+        MsgBox(Err.Description, vbExclamation + vbOKOnly + vbDefaultButton1, "Hata:" & Err.Number & " - Eğitim bilgisi silme sorunu oluştu:")
+        On Error Resume Next
+        rs.close()
+        cn.close()
     End Sub
 
 #End Region

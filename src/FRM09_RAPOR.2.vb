@@ -77,6 +77,7 @@ Devam:
         End If
 
         dgENVRAPOR.DataSource = Nothing
+        On Error GoTo HATA
         VeritabaninaBaglan()
 
         Dim SORGUfrm091 As OleDb.OleDbCommand
@@ -92,6 +93,11 @@ Devam:
         con.Close()
 
         dgENVRAPOR.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
+        Exit Sub
+HATA:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Hata:" & Err.Number & " - Rapor sorgulama sorunu oluştu:")
+        On Error Resume Next
+        con.Close()
     End Sub
 
     Private Sub cmdENVRAPORDEGISTIR_Click(sender As Object, e As EventArgs) Handles cmdENVRAPORDEGISTIR.Click
@@ -173,12 +179,12 @@ Devam:
                 .Cells.EntireColumn.AutoFit()
                 .Cells(1, 1).Select()
             End With
+            MsgBox("Bilgiler Excel'e aktarıldı.", MsgBoxStyle.Information, "İşlem tamam.")
         Catch ex As Exception
             MsgBox("Export Excel Error " + ex.Message)
         Finally
             Cursor.Current = System.Windows.Forms.Cursors.Default
             xlAp = Nothing
-            MsgBox("Bilgiler Excel'e aktarıldı.", MsgBoxStyle.Information, "İşlem tamam.")
         End Try
     End Sub
 

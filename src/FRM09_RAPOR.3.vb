@@ -23,6 +23,7 @@ Partial Public Class FRM09_RAPOR
         End If
         dgENVRAPOR2.DataSource = Nothing
 
+        On Error GoTo hata
         VeritabaninaBaglan()
 
         Dim cmd As OleDb.OleDbCommand = New OleDb.OleDbCommand(TB, con)
@@ -39,6 +40,11 @@ Partial Public Class FRM09_RAPOR
         con.Close()
         dgENVRAPOR2.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
         lblSQL2.Text = TB
+        Exit Sub
+hata:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Hata:" & Err.Number & " - Rapor sorgulama sorunu oluştu:")
+        On Error Resume Next
+        con.Close()
     End Sub
     Private Sub cmdSIL2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdSIL2.Click
         If lstENVANTERRAPx2.SelectedIndex = -1 Then : MsgBox("Silinecek kriter seçilmedi!", MsgBoxStyle.Exclamation, "Silme işlemi yapılamaz!") : Exit Sub
@@ -53,6 +59,7 @@ Partial Public Class FRM09_RAPOR
         On Error GoTo hata
         lblSQL2.Text = ""
         cbENVRAPORKIMIN2.Text = ""
+        lblID2.Text = "" : lblOLUSTURAN2.Text = ""
         Dim SEC As Object
         SEC = "SELECT * FROM tbl09RAPORKISI WHERE RAPORADI='" & Replace(cbENVRAPORLARI2.Text, "'", "''") & "'"
         BAGLAN() : rs.Open(SEC, cn)
@@ -135,6 +142,7 @@ kapat:
         End If
         dgENVRAPOR2.DataSource = Nothing
 
+        On Error GoTo hata
         VeritabaninaBaglan()
 
         Dim cmd As OleDb.OleDbCommand = New OleDb.OleDbCommand(lblSQL2.Text, con)
@@ -150,6 +158,11 @@ kapat:
         cmd = Nothing : ADR = Nothing : DST = Nothing
         con.Close()
         dgENVRAPOR2.AutoResizeColumns(DataGridViewAutoSizeColumnsMode.AllCells)
+        Exit Sub
+hata:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Hata:" & Err.Number & " - Rapor sorgulama sorunu oluştu:")
+        On Error Resume Next
+        con.Close()
     End Sub
 
     Private Sub cmdENVRAPORDEGISTIR2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdENVRAPORDEGISTIR2.Click
@@ -232,12 +245,12 @@ kapat:
 
                 End With
             End With
+            MsgBox("Bilgiler Excel'e aktarıldı.", MsgBoxStyle.Information, "İşlem tamam.")
         Catch ex As Exception
             MsgBox("Export Excel Error " & ex.Message)
         Finally
             System.Windows.Forms.Cursor.Current = Cursors.Default
             xlap = Nothing
-            MsgBox("Bilgiler Excel'e aktarıldı.", MsgBoxStyle.Information, "İşlem tamam.")
         End Try
     End Sub
 

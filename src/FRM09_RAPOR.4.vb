@@ -55,7 +55,8 @@ Partial Public Class FRM09_RAPOR
         Dim kosulText As Object = ""
         Dim SORGULA As Object
 
-        ' The combo texts must match these strings exactly. Any other text leaves kosulText empty.
+        ' The combo texts must match these strings exactly. Any other text leaves kosulText empty,
+        ' and the query is not run.
         Select Case cbRAP_KOSUL2.Text
             Case "eşit" : kosulText = "="
             Case "eşit değil" : kosulText = "<>"
@@ -66,6 +67,7 @@ Partial Public Class FRM09_RAPOR
             Case "büyük eşit" : kosulText = ">="
             Case "küçük eşit" : kosulText = "<="
         End Select
+        If kosulText = "" Then MsgBox("Sorgulanacak koşul seçiniz!", MsgBoxStyle.Exclamation, "İşlem yapılamaz!") : Exit Sub
 
         ' The typed date is converted with ToOADate and compared numerically against the converted
         ' hire date column. If the text is not a valid date, CDate throws before any query runs.
@@ -206,6 +208,7 @@ Partial Public Class FRM09_RAPOR
                 .Cells.EntireColumn.AutoFit() 'sütün genişliklerini otomatik ayarla
                 .Cells(1, 1).Select()
             End With
+            MsgBox("Bilgiler Excel'e aktarıldı.", MsgBoxStyle.Information, "İşlem tamam.")
 
         Catch ex As Exception
             MsgBox("Export Excel Error " & ex.Message)
@@ -214,8 +217,6 @@ Partial Public Class FRM09_RAPOR
             Cursor.Current = Cursors.Default
             ' Only the local reference is dropped. Excel stays open and visible for the user.
             paramExcel = Nothing
-            ' This runs in Finally, so it appears after the error message too.
-            MsgBox("Bilgiler Excel'e aktarıldı.", MsgBoxStyle.Information, "İşlem tamam.")
 
 
         End Try

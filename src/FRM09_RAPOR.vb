@@ -186,6 +186,7 @@ Partial Public Class FRM09_RAPOR
 
         dgENVRAPOR.DataSource = Nothing
 
+        On Error GoTo HATA
         Call VeritabaninaBaglan()
         Dim komRAPOR As New OleDbCommand(SQLKodu, con)
         Dim GetirRAPOR As New OleDbDataAdapter(komRAPOR)
@@ -207,6 +208,11 @@ Partial Public Class FRM09_RAPOR
 
 
         lblSQL.Text = SQLKodu
+        Exit Sub
+HATA:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Hata:" & Err.Number & " - Rapor sorgulama sorunu oluştu:")
+        On Error Resume Next
+        con.Close()
 
     End Sub
 
@@ -224,6 +230,7 @@ Partial Public Class FRM09_RAPOR
         On Error GoTo GERIDON
         lblSQL.Text = ""
         cbENVRAPORKIMIN.Text = ""
+        lblID.Text = "" : lblOLUSTURAN.Text = ""
 
 
         Dim SQLKodu = "SELECT * FROM tbl09RAPOR WHERE RAPORADI='" & Replace(cbENVRAPORLARI.Text, "'", "''") & "'"

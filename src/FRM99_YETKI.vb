@@ -306,7 +306,7 @@ Yetki_Hatagec:
             Exit Sub
         End If
 
-        If cbADI.Text = "Admin" Then
+        If cbADI.Text.Equals("Admin", StringComparison.OrdinalIgnoreCase) Then
             MsgBox("Admin yetkileri değiştirilemez!", MsgBoxStyle.Critical, "Admin yetkileri değiştirilemez!")
             Exit Sub
         End If
@@ -383,7 +383,7 @@ Yetki_Hatagec:
         End If
 
 
-        If cbADI.Text = "Admin" Then
+        If cbADI.Text.Equals("Admin", StringComparison.OrdinalIgnoreCase) Then
             MsgBox("Bu kullanıcı silinemez!", MsgBoxStyle.Critical, "Admin kullanıcısı silinemez!")
             Exit Sub
         End If
@@ -401,6 +401,7 @@ Yetki_Hatagec:
         Dim YETKISIL As Object
 
         Call BAGLAN()
+        On Error GoTo Yetki_Hatavar
 
         YETKISIL = "DELETE * FROM tbl99YETKI WHERE KULLANICI='" & Replace(cbADI.Text, "'", "''") & "'"
         rs.Open(YETKISIL, cn)
@@ -416,6 +417,12 @@ Yetki_Hatagec:
         Call YetkiFormunuTemizle()
 
         cbADI.DropDownStyle = ComboBoxStyle.DropDownList
+        Exit Sub
+Yetki_Hatavar:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation, "Hata:" + CStr(Err.Number) + " - Kullanıcı silme sorunu oluştu:")
+        On Error Resume Next
+        rs.close()
+        cn.close()
 
     End Sub
 

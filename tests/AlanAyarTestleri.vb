@@ -73,6 +73,40 @@ Public Class AlanAyarTestleri
         Assert.Equal(0L, Deger("SELECT COUNT(*) FROM tbl00SECKATEGORI") + Deger("SELECT COUNT(*) FROM tbl00SECALTKAT"))
     End Sub
 
+    ' A change or delete that the database refuses is reported, and the list stays as it was.
+    <Fact>
+    Public Sub ReddedilenDegisiklikVeSilmeBildirilir()
+        Sorgu("INSERT INTO tbl00SECKATEGORI (KATEGORI) VALUES ('Bilgisayar')")
+        Sorgu("INSERT INTO tbl00SECALTKAT (ALTKATEGORI) VALUES ('Dizüstü')")
+        For Each tablo As String In {"tbl00SECSTATU", "tbl00SECKATEGORI", "tbl00SECALTKAT"}
+            For Each islem As String In {"UPDATE", "DELETE"}
+                Sorgu("CREATE TRIGGER " & islem & tablo & " BEFORE " & islem & " ON " & tablo & " BEGIN SELECT RAISE(ABORT, 'Kayıt kilitli'); END")
+            Next
+        Next
+        Cevapla(DialogResult.Yes, DialogResult.Yes, DialogResult.Yes, DialogResult.Yes, DialogResult.Yes, DialogResult.Yes)
+        Calistir(Sub()
+                     Dim f = Form()
+                     Olay(f, "FRM00_ALANAYAR_Load")
+                     f.lstSTATU.SelectedIndex = 0
+                     f.txtSTATU.Text = "Geçici"
+                     f.KaydetSTATU.PerformClick()
+                     f.SilSTATU.PerformClick()
+                     f.lstKATEGORI.SelectedIndex = 0
+                     f.txtKATEGORI.Text = "Donanım"
+                     f.KaydetKAT.PerformClick()
+                     f.SilKAT.PerformClick()
+                     f.lstALTKATEGORI.SelectedIndex = 0
+                     f.txtALTKATEGORI.Text = "Masaüstü"
+                     f.KaydetALTKAT.PerformClick()
+                     f.SilALTKAT.PerformClick()
+                 End Sub)
+        Assert.Equal(6, Mesajlar.Where(Function(m) m.Contains("Kayıt kilitli")).Count())
+        Assert.Equal(12, Mesajlar.Count)
+        Assert.Equal("Kadrolu", Deger("SELECT STATU FROM tbl00SECSTATU"))
+        Assert.Equal("Bilgisayar", Deger("SELECT KATEGORI FROM tbl00SECKATEGORI"))
+        Assert.Equal("Dizüstü", Deger("SELECT ALTKATEGORI FROM tbl00SECALTKAT"))
+    End Sub
+
     <Fact>
     Public Sub YardimVeYetkiler()
         modBAGLAN.yetkiotoalankaydet = "Hayır"

@@ -80,6 +80,17 @@ Public Class EnvanterTestleri
         Assert.Equal("() adına kayıtlı iken Ayşe Yılmaz(111) kişisine Çalışma süresi boyunca zimmetlenmiştir.", Deger("SELECT ZIMMET_LOG FROM tbl02ZIMMETLOG WHERE SERI_NO='SN1'"))
         Assert.Equal("Admin", Deger("SELECT ISLEM_YAPAN FROM tbl02ZIMMETLOG"))
         Assert.Equal("", Al(Function() Form().cbSERINO.Text))
+        ' A name that is no personnel record leaves the person's ID empty; the item is saved all the same.
+        YeniUrunDoldur("SN2")
+        Calistir(Sub()
+                     Form().cbPERS_ADI.Text = "Kayıtsız Kişi"
+                     Olay(Form(), "cbPERS_ADI_LostFocus")
+                     Form().cbZIMMETTUR.Text = "Kalıcı olarak verildi"
+                     Form().menuEKLE.PerformClick()
+                 End Sub)
+        Assert.Equal({"Kayıt eklendi.", "Kayıt eklendi."}, Mesajlar)
+        Assert.Equal("Kayıtsız Kişi", Deger("SELECT ADI FROM tbl02ZIMMETLOG WHERE SERI_NO='SN2'"))
+        Assert.Equal(New Date(9999, 1, 1), CDate(Deger("SELECT SONKULLANMA_TARIHI FROM tbl02ASSET WHERE SERI_NO='SN2'")))
     End Sub
 
     <Fact>
@@ -205,6 +216,15 @@ Public Class EnvanterTestleri
         Assert.Equal(3L, Deger("SELECT KISI_ID FROM tbl02ASSET WHERE SERI_NO='SN1'"))
         Assert.Equal(New Date(2020, 6, 5), CDate(Deger("SELECT TESLIM_TARIHI FROM tbl02ASSET WHERE SERI_NO='SN1'")))
         Assert.Equal("Ayşe Yılmaz(111) adına kayıtlı iken DEPO-ARIZALI(DEPO-ARIZALI) kişisine DEPO zimmetlenmiştir.", Deger("SELECT ZIMMET_LOG FROM tbl02ZIMMETLOG"))
+        Cevapla(DialogResult.Yes)
+        Calistir(Sub()
+                     Form().lstURUNLER.SelectedIndex = 0
+                     Olay(Form(), "lstURUNLER_DoubleClick")
+                     Form().cbPERS_ADI.Text = "Kayıtsız Kişi"
+                     Olay(Form(), "cbPERS_ADI_LostFocus")
+                     Form().menuDEGISTIR.PerformClick()
+                 End Sub)
+        Assert.Equal("Kayıtsız Kişi", Deger("SELECT ADI FROM tbl02ASSET WHERE SERI_NO='SN1'"))
         Ara("Seri no ya göre", "SN")
         Cevapla(DialogResult.Yes)
         Calistir(Sub()
@@ -230,6 +250,15 @@ Public Class EnvanterTestleri
         Assert.Equal({"Kaç adet çoğaltılsın?", "Ürün çoğaltma işlemi tamamlandı."}, Mesajlar)
         Assert.Equal({"SN1-Copy1", "SN1-Copy2"}, Enumerable.Range(1, 2).Select(Function(i) CStr(Deger("SELECT SERI_NO FROM tbl02ASSET WHERE BARKOD=?", "B1-Copy" & i))))
         Assert.Equal(2L, Deger("SELECT COUNT(*) FROM tbl02ASSET WHERE KISI_ID=1 AND TC_NO='DEPO-YENİ' AND ZIMMET_TURU='DEPO'"))
+        ' A copy that the database refuses stops the run, and no success is reported.
+        Sorgu("CREATE UNIQUE INDEX TEKSERI ON tbl02ASSET (SERI_NO)")
+        Sorgu("DELETE FROM tbl02ASSET WHERE SERI_NO='SN1-Copy1'")
+        Mesajlar.Clear()
+        Cevapla("3")
+        Calistir(Sub() Form().menuCOGALT.PerformClick())
+        Assert.StartsWith("Ürün kaydetme işlemi yapılamadı!", Mesajlar(1))
+        Assert.Equal(2, Mesajlar.Count)
+        Assert.Equal(0L, Deger("SELECT COUNT(*) FROM tbl02ASSET WHERE SERI_NO='SN1-Copy3'"))
         Mesajlar.Clear()
         Oturum("Demo")
         Calistir(Sub() Form().menuCOGALT.PerformClick())
@@ -257,17 +286,21 @@ Public Class EnvanterTestleri
     <Fact>
     Public Sub ResimVeFaturaSecilirResimGosterilirEksikFaturaSoylenir_CikisKapatir()
         File.WriteAllBytes("C:\IXRIZA\_FOTO_ENV\urun.png", KisilerTestleri.Resim())
-        Dim secilen As String = Path.Combine(Path.GetTempPath(), "urun.png")
+        Dim secilen As String = Path.Combine(Path.GetTempPath(), "secilen-urun.png")
         File.WriteAllBytes(secilen, KisilerTestleri.Resim())
         Ac()
         Cevapla(secilen)
         Calistir(Sub() Tikla(Form().cmdSECURUNRESMI))
         Cevapla(secilen)
         Calistir(Sub()
-                     Assert.Equal("urun.png", Form().txtRESIMLINKI.Text)
+                     ' A file picked from another folder keeps its path; a bare name is in the folder.
+                     Assert.Equal(secilen, Form().txtRESIMLINKI.Text)
+                     Assert.NotNull(Form().PictureBox1.Image)
+                     Form().txtRESIMLINKI.Text = "urun.png"
                      Assert.NotNull(Form().PictureBox1.Image)
                      Tikla(Form().cmdSECFATURA)
-                     Assert.Equal("urun.png", Form().txtFATURALINKI.Text)
+                     Assert.Equal(secilen, Form().txtFATURALINKI.Text)
+                     Form().txtFATURALINKI.Text = "fatura.pdf"
                      Olay(Form(), "lblFATURAAC_Click")
                      Form().txtFATURALINKI.Text = ""
                      Olay(Form(), "lblFATURAAC_Click")

@@ -288,6 +288,10 @@ Public Class KisilerTestleri
         Dim id As Long = KisiId("111")
         Sorgu("INSERT INTO tbl02ASSET (SERI_NO, TC_NO, ADI, KISI_ID, ZIMMET_TURU) VALUES ('SN1', '111', 'Ayşe Yılmaz', ?, 'DEPO')", id)
         Ac()
+        Calistir(Sub()
+                     Form().menuKisiyiExceleAt.PerformClick()
+                     Form().menuListelenenKisileriExceleAt.PerformClick()
+                 End Sub)
         Yukle("Ayşe")
         Calistir(Sub() Tikla(Form().cmdZIMMETLISTELE))
         Calistir(Sub() Tikla(Form().cmdZIMMETIEXCELEAT))
@@ -297,19 +301,18 @@ Public Class KisilerTestleri
         Assert.Equal("SN1", ExcelTestleri.Sayfa()(1)(2))
         Calistir(Sub() Form().menuListelenenKisileriExceleAt.PerformClick())
         Assert.Equal(2, ExcelTestleri.Sayfa().Count)
-        Assert.Equal({"Bilgiler Excel'e aktarıldı.", "Bilgiler Excel'e aktarılmıştır."}, Mesajlar)
+        Assert.Equal({"Kişi seçilmediği için işlem yapılamaz!", "Excel'e atılacak bilgi sorgulanmamış!", "Bilgiler Excel'e aktarıldı.", "Bilgiler Excel'e aktarılmıştır."}, Mesajlar)
     End Sub
 
     <Fact>
-    Public Sub ResimSecilirVeKlasordenGosterilir()
-        File.WriteAllBytes("C:\IXRIZA\_FOTO_PERS\secilen.png", Resim())
+    Public Sub ResimBaskaKlasordenSecilirVeGosterilir()
         Dim secilen As String = Path.Combine(Path.GetTempPath(), "secilen.png")
         File.WriteAllBytes(secilen, Resim())
         Ac()
         Cevapla(secilen)
         Calistir(Sub()
                      Tikla(Form().cmdRESIMBUL)
-                     Assert.Equal("secilen.png", Form().txtPERS_RESIM.Text)
+                     Assert.Equal(secilen, Form().txtPERS_RESIM.Text)
                      Assert.NotNull(Form().PicPERSONEL.Image)
                  End Sub)
     End Sub

@@ -103,6 +103,34 @@ Public Class RaporTestleri
         Assert.Equal("SELECT * FROM tbl02ASSET WHERE CDbl(CDate(FATURA_TARIHI))<=43997", Al(Function() Form().lblSQL.Text))
     End Sub
 
+    ' A criterion or a stored report that the database refuses is reported on both tabs.
+    <Fact>
+    Public Sub ReddedilenSorgularBildirilir()
+        Sorgu("INSERT INTO tbl09RAPOR (RAPORADI, RAPORKODU, KULLANICI, PAYLASIM) VALUES ('Eski', 'SELECT * FROM tbl02ASSET WHERE YOK=1', 'Admin', 'Bana özel')")
+        Sorgu("INSERT INTO tbl09RAPORKISI (RAPORADI, RAPORKODU, KULLANICI, PAYLASIM) VALUES ('Eski', 'SELECT * FROM tbl03PERSONEL WHERE YOK=1', 'Admin', 'Bana özel')")
+        Ac()
+        Kriter("FATURA_TARIHI", "büyük", "01.01.2020 12:00")
+        Calistir(Sub()
+                     Dim f = Form()
+                     Tikla(f.cmdENVRAPORLA)
+                     f.cbRAP_ALAN2.SelectedItem = "ISBASI_TARIHI"
+                     f.cbRAP_KOSUL2.SelectedItem = "büyük"
+                     f.txtRAP_KRITER2.Text = "01.01.2016 12:00"
+                     Tikla(f.cmdEKLE2)
+                     Tikla(f.cmdENVRAPORLA2)
+                     Assert.Equal("", f.lblSQL.Text & f.lblSQL2.Text)
+                     f.cbENVRAPORLARI.SelectedIndex = -1
+                     f.cbENVRAPORLARI.SelectedIndex = 0
+                     Tikla(f.cmdENVHAZIRRAPORLA)
+                     f.cbENVRAPORLARI2.SelectedIndex = -1
+                     f.cbENVRAPORLARI2.SelectedIndex = 0
+                     Tikla(f.cmdENVHAZIRRAPORLA2)
+                 End Sub)
+        Assert.Equal(4, Mesajlar.Count)
+        Assert.All(Mesajlar.Take(2), Sub(m) Assert.Contains("syntax error", m))
+        Assert.All(Mesajlar.Skip(2), Sub(m) Assert.Contains("YOK", m))
+    End Sub
+
     <Fact>
     Public Sub RaporKaydedilirSecilirCalisirDegisirTemizlenirVeExceleAktarilir()
         Sorgu("INSERT INTO tbl09RAPOR (RAPORADI, RAPORKODU, KULLANICI, PAYLASIM) VALUES ('A raporu', 'x', 'Admin', 'Bana özel')")

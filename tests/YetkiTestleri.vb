@@ -65,6 +65,15 @@ Public Class YetkiTestleri
         Assert.Equal({"Admin yetkileri değiştirilemez!", "Veli adlı kullanıcının yetkilerini aşağıdaki gibi değiştirmek istiyor musunuz?", "Yetkiler değiştirildi. Programdan çıkıp tekrar giriş yapılması gereklidir."}, Mesajlar)
         Assert.Equal("Evet", Deger("SELECT LOGIN FROM tbl99YETKI WHERE KULLANICI='Veli'"))
         Assert.Equal("Hayır", Deger("SELECT PERSONELGOR FROM tbl99YETKI WHERE KULLANICI='Veli'"))
+        ' The database matches names whatever their case, and so does the guard.
+        Mesajlar.Clear()
+        Calistir(Sub()
+                     Form().menuYENI.PerformClick()
+                     Form().cbADI.Text = "ADMIN"
+                     Form().menuDEGISTIR.PerformClick()
+                 End Sub)
+        Assert.Equal({"Admin yetkileri değiştirilemez!"}, Mesajlar)
+        Assert.Equal("Evet", Deger("SELECT PERSONELGOR FROM tbl99YETKI WHERE KULLANICI='Admin'"))
     End Sub
 
     <Fact>
@@ -79,7 +88,12 @@ Public Class YetkiTestleri
                      Form().menuSIL.PerformClick()
                      Assert.Equal(1, Form().cbADI.Items.Count)
                  End Sub)
-        Assert.Equal({"Bu kullanıcı silinemez!", "Veli isimli kullanıcıyı silmek istediğinize emin misiniz?", "Kullanıcı silindi."}, Mesajlar)
+        Calistir(Sub()
+                     Form().menuYENI.PerformClick()
+                     Form().cbADI.Text = "ADMIN"
+                     Form().menuSIL.PerformClick()
+                 End Sub)
+        Assert.Equal({"Bu kullanıcı silinemez!", "Veli isimli kullanıcıyı silmek istediğinize emin misiniz?", "Kullanıcı silindi.", "Bu kullanıcı silinemez!"}, Mesajlar)
         Assert.Equal(1L, Deger("SELECT COUNT(*) FROM tbl99YETKI"))
     End Sub
 
