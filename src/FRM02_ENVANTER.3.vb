@@ -39,7 +39,7 @@ Partial Public Class FRM02_ENVANTER
         ' of showing the old image.
         If Me.PictureBox1.Image IsNot Nothing Then Me.PictureBox1.Image.Dispose()
         Me.PictureBox1.Image = Nothing
-        Me.PictureBox1.Image = Image.FromFile(If(System.IO.Path.IsPathRooted(Me.txtRESIMLINKI.Text), Me.txtRESIMLINKI.Text, "C:\IXRIZA\_FOTO_ENV\" + Me.txtRESIMLINKI.Text))
+        Me.PictureBox1.Image = Image.FromFile(DosyaYolu("C:\IXRIZA\_FOTO_ENV\", Me.txtRESIMLINKI.Text))
     End Sub
 
     Private Sub cmdSECFATURA_Click(sender As Object, e As EventArgs) Handles cmdSECFATURA.Click

@@ -166,7 +166,7 @@ tamam:
         End If
         Dim sPATH
         ' The invoice link is a full path, or a file name under this fixed folder.
-        sPATH = If(Path.IsPathRooted(txtFATURALINKI.Text), txtFATURALINKI.Text, "C:\IXRIZA\_FATURALAR\" & txtFATURALINKI.Text)
+        sPATH = DosyaYolu("C:\IXRIZA\_FATURALAR\", txtFATURALINKI.Text)
 
         If File.Exists(sPATH) Then
             ' Opens the file with whatever program Windows has associated with its type.

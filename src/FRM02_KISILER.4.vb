@@ -35,7 +35,7 @@ Partial Public Class FRM02_KISILER
         ' The old image is removed first, so a missing or empty file name leaves the box empty
         ' instead of showing the previous photo.
         Me.PicPERSONEL.Image = Nothing
-        Me.PicPERSONEL.Image = Image.FromFile(If(System.IO.Path.IsPathRooted(txtPERS_RESIM.Text), txtPERS_RESIM.Text, "C:\IXRIZA\_FOTO_PERS\" & txtPERS_RESIM.Text))
+        Me.PicPERSONEL.Image = Image.FromFile(DosyaYolu("C:\IXRIZA\_FOTO_PERS\", txtPERS_RESIM.Text))
     End Sub
 
     Private Sub cmdRESIMBUL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRESIMBUL.Click
@@ -239,7 +239,7 @@ Partial Public Class FRM02_KISILER
         txtEVADRES.Text = dgPERSONEL.Item(18, i).Value
         txtNOT1.Text = dgPERSONEL.Item(19, i).Value
         txtPERS_RESIM.Text = dgPERSONEL.Item(21, i).Value
-        Me.PicPERSONEL.Image = Image.FromFile(If(System.IO.Path.IsPathRooted(dgPERSONEL.Item(21, i).Value), dgPERSONEL.Item(21, i).Value, "C:\IXRIZA\_FOTO_PERS\" & dgPERSONEL.Item(21, i).Value))
+        Me.PicPERSONEL.Image = Image.FromFile(DosyaYolu("C:\IXRIZA\_FOTO_PERS\", dgPERSONEL.Item(21, i).Value))
         cbPERS_DURUM.Text = dgPERSONEL.Item(22, i).Value
         cbEGITIM.Text = dgPERSONEL.Item(23, i).Value
         txtOKUL.Text = dgPERSONEL.Item(24, i).Value

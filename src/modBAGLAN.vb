@@ -36,4 +36,9 @@ Public Module modBAGLAN
         con = New OleDbConnection(Baglanti)
     End Sub
 
+    ''' <summary>A stored file link: a full path as it is, a bare name under its folder.</summary>
+    Public Function DosyaYolu(klasor As String, ad As String) As String
+        Return If(IO.Path.IsPathRooted(ad), ad, klasor & ad)
+    End Function
+
 End Module
