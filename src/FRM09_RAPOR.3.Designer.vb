@@ -1,4 +1,0 @@
-Partial Class FRM09_RAPOR
-    Inherits System.Windows.Forms.Form
-
-End Class
