@@ -30,7 +30,6 @@ Partial Public Class FRM02_ENVANTER
         Dim datKATARA As OleDbDataAdapter
         Dim dsKATARA As DataSet
         Dim sql As String 'if içinde alacak sql değeri
-        Dim kaysayi As Integer
         Dim basilacakKolon As String
         Dim MesajGoster As String
         '-----------------------------------DİKKAT DİKKAT DİKKAT--------------------------------
@@ -91,8 +90,7 @@ Partial Public Class FRM02_ENVANTER
         datKATARA = New OleDbDataAdapter(cmdKATARA)
         dsKATARA = New DataSet
         ' The table name given here must match the one read back on the next lines.
-        kaysayi = datKATARA.Fill(dsKATARA, "tbl02ASSET")
-        kaysayi.ToString()
+        datKATARA.Fill(dsKATARA, "tbl02ASSET")
         lstURUNLER.DataSource = dsKATARA.Tables("tbl02ASSET")
         ' Only SERI_NO is shown; the other selected columns stay in the bound rows.
         lstURUNLER.DisplayMember = basilacakKolon

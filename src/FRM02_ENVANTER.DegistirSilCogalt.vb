@@ -25,13 +25,13 @@ Partial Public Class FRM02_ENVANTER
         Dim VALteslimtarihi As Date = FormatDateTime(dtpTESLIM.Value, vbShortDate)
         Dim VALsonkullanmatarihi As Date = FormatDateTime(dtpSONKULLANMA.Value, vbShortDate)
 
-        Dim sSQL As Object
+        Dim sSQL As String
         On Error GoTo hata
         ' OleDb ignores parameter names and binds each ? by position, so the AddWithValue calls
         ' below must stay in the same order as the columns here, with ID last for the WHERE.
         sSQL = "UPDATE tbl02ASSET SET BARKOD=?, SERI_NO=?, ALINDIGI_FIRMA=?, FATURA_NO=?, FATURA_TARIHI=?, GARANTI_BITIS_TARIHI=?, URUN_BEDELI=?, FATURA_LINKI=?, MARKA=?, MODEL=?, KATEGORI=?, ALTKATEGORI=?, TANIM=?, ACIKLAMA=?, GORSEL_LINKI=?, KISI_ID=?, ADI=?, TC_NO=?, TESLIM_TARIHI=?, SONKULLANMA_TARIHI=?, ZIMMET_TURU=?, ISLEM_YAPAN=?, ISLEM_SAATI=? WHERE ID=?"
         VeritabaninaBaglan()
-        Dim cmdDEGISTIR As New OleDb.OleDbCommand(CStr(sSQL), con)
+        Dim cmdDEGISTIR As New OleDb.OleDbCommand(sSQL, con)
         cmdDEGISTIR.Parameters.AddWithValue("@BARKOD", cbBARKOD.Text)
         cmdDEGISTIR.Parameters.AddWithValue("@SERI_NO", cbSERINO.Text)
         cmdDEGISTIR.Parameters.AddWithValue("@ALINDIGI_FIRMA", cmFIRMA.Text)

@@ -27,9 +27,7 @@ Partial Public Class FRM02_ENVANTER
 
         ADAPTER = New OleDbDataAdapter(SorguPERS)
         DS = New DataSet
-        Dim diyalog As String
-        ' Fill returns the number of rows loaded, and that count is kept here as text.
-        diyalog = ADAPTER.Fill(DS, "tbl03PERSONEL").ToString()
+        ADAPTER.Fill(DS, "tbl03PERSONEL")
         Me.cbPERS_ADI.DataSource = DS.Tables("tbl03PERSONEL")
         Me.cbPERS_ADI.DisplayMember = "ADI_SOYADI"
         ' Binding selects the first row, so the text is cleared afterwards to leave no staff

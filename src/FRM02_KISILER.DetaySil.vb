@@ -10,7 +10,6 @@ Partial Public Class FRM02_KISILER
         ' The value is wrapped in % on both sides, so this is a substring match. For example, "12"
         ' also finds "0123" and "9120".
         KomutPERSONEL.Parameters.AddWithValue("?", "%" & txtPERS_SICIL.Text & "%")
-        Dim SQL2 = "SELECT * FROM tbl03PERSONEL WHERE SICIL_NO Like '%" & txtPERS_SICIL.Text & "%' ORDER BY SICIL_NO ASC"
         Dim VeriPERSONEL As New OleDbDataAdapter(KomutPERSONEL)
         Dim OzetPERSONEL As New DataSet
         VeriPERSONEL.Fill(OzetPERSONEL, "tbl03PERSONEL")
@@ -76,7 +75,6 @@ Partial Public Class FRM02_KISILER
 
             Dim KomutPERSONEL As New OleDbCommand("SELECT * FROM tbl03PERSONEL WHERE ADI_SOYADI Like ? ORDER BY ADI_SOYADI ASC", con)
             KomutPERSONEL.Parameters.AddWithValue("?", "%" & cbPERS_ADI.Text & "%")
-            Dim SQL2 = "SELECT * FROM tbl03PERSONEL WHERE ADI_SOYADI Like '%" & cbPERS_ADI.Text & "%' ORDER BY ADI_SOYADI ASC"
             Dim VeriPERSONEL As New OleDbDataAdapter(KomutPERSONEL)
             Dim OzetPERSONEL As New DataSet
             VeriPERSONEL.Fill(OzetPERSONEL, "tbl03PERSONEL")

@@ -211,7 +211,6 @@ hata:
 
         Dim dadOrdersByCustomer As OleDbDataAdapter
         Dim dsOrdersByCustomer As DataSet
-        Dim tableName As Object = "SELECT * FROM tbl03PERSONEL WHERE STATU Like '%" & cbSTATU.Text & "%' ORDER BY KISI_ID ASC"
         dadOrdersByCustomer = New OleDbDataAdapter(cmdOrdersByCustomer)
         dsOrdersByCustomer = New DataSet()
         dadOrdersByCustomer.Fill(dsOrdersByCustomer, "tbl03PERSONEL")
@@ -239,7 +238,6 @@ hata:
 
         Dim dadOrdersByCustomer As OleDbDataAdapter
         Dim dsOrdersByCustomer As DataSet
-        Dim tableName As Object = "SELECT * FROM tbl03PERSONEL WHERE CINSIYET Like '%" & cbCINSIYET.Text & "%' ORDER BY KISI_ID ASC"
         dadOrdersByCustomer = New OleDbDataAdapter(cmdOrdersByCustomer)
         dsOrdersByCustomer = New DataSet()
         dadOrdersByCustomer.Fill(dsOrdersByCustomer, "tbl03PERSONEL")
@@ -267,7 +265,6 @@ hata:
 
         Dim dadOrdersByCustomer As OleDbDataAdapter
         Dim dsOrdersByCustomer As DataSet
-        Dim tableName As Object = "SELECT * FROM tbl03PERSONEL WHERE DEPARTMAN Like '%" & cbPERS_DEPART.Text & "%' ORDER BY KISI_ID ASC"
         dadOrdersByCustomer = New OleDbDataAdapter(cmdOrdersByCustomer)
         dsOrdersByCustomer = New DataSet()
         dadOrdersByCustomer.Fill(dsOrdersByCustomer, "tbl03PERSONEL")
@@ -295,7 +292,6 @@ hata:
 
         Dim dadOrdersByCustomer As OleDbDataAdapter
         Dim dsOrdersByCustomer As DataSet
-        Dim tableName As Object = "SELECT * FROM tbl03PERSONEL WHERE DURUM Like '%" & cbPERS_DURUM.Text & "%' ORDER BY KISI_ID ASC"
         dadOrdersByCustomer = New OleDbDataAdapter(cmdOrdersByCustomer)
         dsOrdersByCustomer = New DataSet()
         dadOrdersByCustomer.Fill(dsOrdersByCustomer, "tbl03PERSONEL")

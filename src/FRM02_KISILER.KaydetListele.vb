@@ -58,10 +58,6 @@ Partial Public Class FRM02_KISILER
         GirisTarih = FormatDateTime(dtpGIRIS.Value, vbShortDate)
         CikisTarih = FormatDateTime(dtpCIKIS.Value, vbShortDate)
         DogumTarih = FormatDateTime(dtpDOGUM.Value, vbShortDate)
-        'KULLANICI BULUNUYOR
-        Dim kalem As String
-        kalem = Environ$("username") + "/" + Environ$("COMPUTERNAME")
-        'KULLANICI BULUNDU**********************************
         Dim msg As String
         Dim SQL As String
         BAGLAN()
@@ -256,8 +252,6 @@ LogEnd2:
         ' % is the wildcard on both sides, so partial names match. An empty name becomes '%%' and
         ' lists every row.
         myConn.Parameters.AddWithValue("?", "%" & cbPERS_ADI.Text & "%")
-        Dim strSQL As Object
-        strSQL = "SELECT * FROM tbl03PERSONEL WHERE ADI_SOYADI Like '%" & cbPERS_ADI.Text & "%' ORDER BY ADI_SOYADI ASC"
         Dim myAdapter As OleDbDataAdapter
         myAdapter = New OleDbDataAdapter(myConn)
         Dim myDataSet As DataSet
@@ -295,8 +289,6 @@ LogEnd2:
         ' A partial number matches any TC_NO that contains it. An empty box lists all rows, sorted
         ' by TC_NO.
         myConn.Parameters.AddWithValue("?", "%" & txtPERS_TC.Text & "%")
-        Dim strSQL As Object
-        strSQL = "SELECT * FROM tbl03PERSONEL WHERE TC_NO Like '%" & txtPERS_TC.Text & "%' ORDER BY ADI_SOYADI ASC"
         Dim myAdapter As OleDbDataAdapter
         myAdapter = New OleDbDataAdapter(myConn)
         Dim myDataSet As DataSet

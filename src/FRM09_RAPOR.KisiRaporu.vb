@@ -311,7 +311,7 @@ kapat:
         cmd.Parameters.AddWithValue("@KRITER", "%" & txtENVGECKRITER.Text & "%")
         adp = New OleDb.OleDbDataAdapter(cmd)
         dst = New DataSet
-        adp.Fill(dst, "tbl02ZIMMETLOG").ToString()
+        adp.Fill(dst, "tbl02ZIMMETLOG")
 
         lstENVGEC.DataSource = dst.Tables("tbl02ZIMMETLOG")
         lstENVGEC.DisplayMember = Fld
