@@ -186,57 +186,57 @@ tamam:
     Private Sub lblFIRMAYUKLE_Click(sender As Object, e As EventArgs) Handles lblFIRMAYUKLE.Click
         VeritabaninaBaglan()
         ' GROUP BY yields one row per distinct stored value, so the list has no duplicates.
-        Dim veriadaptoru As New OleDb.OleDbCommand("SELECT ALINDIGI_FIRMA FROM tbl02ASSET GROUP BY ALINDIGI_FIRMA", con)
-        Dim data_Adaptoru As New OleDb.OleDbDataAdapter(veriadaptoru)
+        Dim veriKomutu As New OleDb.OleDbCommand("SELECT ALINDIGI_FIRMA FROM tbl02ASSET GROUP BY ALINDIGI_FIRMA", con)
+        Dim data_Adaptoru As New OleDb.OleDbDataAdapter(veriKomutu)
         Dim dtset As New DataSet
         data_Adaptoru.Fill(dtset, "tblASSET")
         cmFIRMA.DataSource = dtset.Tables("tblASSET")
         cmFIRMA.DisplayMember = "ALINDIGI_FIRMA"
         ' Errors from the query or Fill above are not caught. Only this cleanup ignores errors.
         On Error Resume Next
-        veriadaptoru = Nothing
+        veriKomutu = Nothing
         data_Adaptoru = Nothing
         dtset = Nothing
         con.Close()
     End Sub
     Private Sub lblMARKAYUKLE_Click(sender As Object, e As EventArgs) Handles lblMARKAYUKLE.Click
         VeritabaninaBaglan()
-        Dim veriadaptoru As New OleDb.OleDbCommand("SELECT MARKA FROM tbl02ASSET GROUP BY MARKA", con)
-        Dim data_Adaptoru As New OleDb.OleDbDataAdapter(veriadaptoru)
+        Dim veriKomutu As New OleDb.OleDbCommand("SELECT MARKA FROM tbl02ASSET GROUP BY MARKA", con)
+        Dim data_Adaptoru As New OleDb.OleDbDataAdapter(veriKomutu)
         Dim dtset As New DataSet
         data_Adaptoru.Fill(dtset, "tblASSET")
         cbMARKA.DataSource = dtset.Tables("tblASSET")
         cbMARKA.DisplayMember = "MARKA"
         On Error Resume Next
-        veriadaptoru = Nothing
+        veriKomutu = Nothing
         data_Adaptoru = Nothing
         dtset = Nothing
         con.Close()
     End Sub
     Private Sub lblMODELYUKLE_Click(sender As Object, e As EventArgs) Handles lblMODELYUKLE.Click
         VeritabaninaBaglan()
-        Dim veriadaptoru As New OleDb.OleDbCommand("SELECT MODEL FROM tbl02ASSET GROUP BY MODEL", con)
-        Dim data_Adaptoru As New OleDb.OleDbDataAdapter(veriadaptoru)
+        Dim veriKomutu As New OleDb.OleDbCommand("SELECT MODEL FROM tbl02ASSET GROUP BY MODEL", con)
+        Dim data_Adaptoru As New OleDb.OleDbDataAdapter(veriKomutu)
         Dim dtset As New DataSet
         data_Adaptoru.Fill(dtset, "tblASSET")
         cbMODEL.DataSource = dtset.Tables("tblASSET")
         cbMODEL.DisplayMember = "MODEL"
         On Error Resume Next
-        veriadaptoru = Nothing
+        veriKomutu = Nothing
         data_Adaptoru = Nothing
         dtset = Nothing
         con.Close()
     End Sub
     Private Sub lblTANIMYUKLE_Click(sender As Object, e As EventArgs) Handles lblTANIMYUKLE.Click
         VeritabaninaBaglan()
-        Dim veriadaptoru As New OleDb.OleDbCommand("SELECT TANIM FROM tbl02ASSET GROUP BY TANIM", con)
-        Dim data_Adaptoru As New OleDb.OleDbDataAdapter(veriadaptoru)
+        Dim veriKomutu As New OleDb.OleDbCommand("SELECT TANIM FROM tbl02ASSET GROUP BY TANIM", con)
+        Dim data_Adaptoru As New OleDb.OleDbDataAdapter(veriKomutu)
         Dim dtset As New DataSet
         data_Adaptoru.Fill(dtset, "tblASSET")
         cbURUNTANIM.DataSource = dtset.Tables("tblASSET")
         cbURUNTANIM.DisplayMember = "TANIM"
         On Error Resume Next
-        veriadaptoru = Nothing
+        veriKomutu = Nothing
         data_Adaptoru = Nothing
         dtset = Nothing
         con.Close()

@@ -115,10 +115,10 @@ Partial Public Class FRM02_KISILER
         KontrolSQL = "SELECT ADI,TC_NO,ZIMMET_TURU FROM tbl02ASSET WHERE TC_NO='" & Replace(txtPERS_TC.Text, "'", "''") & "' AND ZIMMET_TURU='Çalışma süresi boyunca'"
         rs.Open(KontrolSQL, cn)
         'Zimmet kontrolü
-        On Error GoTo 2222
+        On Error GoTo zimmetyok
         ' When the query finds no row, reading the first row's field raises an error, and the
-        ' handler above sends control to 2222. So a person with no matching equipment reaches the
-        ' confirmation through the error path, not through this If.
+        ' handler above sends control to zimmetyok. So a person with no matching equipment reaches
+        ' the confirmation through the error path, not through this If.
         If rs("ADI").Value <> "" Then 'open olduğunda kayıtta ZİMMET var ise
             On Error Resume Next
             rs.Close()
@@ -127,7 +127,7 @@ Partial Public Class FRM02_KISILER
             MsgBox("Bu kişide zimmet vardır." & vbNewLine & "Kullanıcıyı silmeden önce zimmet sorunu çözülmelidir!", MsgBoxStyle.Exclamation, "DİKKAT!")
             Exit Sub
         End If
-2222:
+zimmetyok:
         If MsgBox(cbPERS_ADI.Text & " isimli kişiyi silmek istediğinize emin misiniz?", MsgBoxStyle.Question + vbYesNo, "Kayıt silinecek!") = vbNo Then
             rs.Close() : cn.Close()
             Exit Sub

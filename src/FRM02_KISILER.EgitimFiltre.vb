@@ -206,20 +206,20 @@ hata:
 
         VeritabaninaBaglan()
 
-        Dim cmdOrdersByCustomer As OleDbCommand = New OleDbCommand("SELECT * FROM tbl03PERSONEL WHERE STATU Like ? ORDER BY KISI_ID ASC", con)
-        cmdOrdersByCustomer.Parameters.AddWithValue("@STATU", "%" & cbSTATU.Text & "%")
+        Dim KomutPERSONEL As OleDbCommand = New OleDbCommand("SELECT * FROM tbl03PERSONEL WHERE STATU Like ? ORDER BY KISI_ID ASC", con)
+        KomutPERSONEL.Parameters.AddWithValue("@STATU", "%" & cbSTATU.Text & "%")
 
-        Dim dadOrdersByCustomer As OleDbDataAdapter
-        Dim dsOrdersByCustomer As DataSet
-        dadOrdersByCustomer = New OleDbDataAdapter(cmdOrdersByCustomer)
-        dsOrdersByCustomer = New DataSet()
-        dadOrdersByCustomer.Fill(dsOrdersByCustomer, "tbl03PERSONEL")
-        dgPERSONEL.DataSource = dsOrdersByCustomer.Tables("tbl03PERSONEL").DefaultView
+        Dim VeriPERSONEL As OleDbDataAdapter
+        Dim OzetPERSONEL As DataSet
+        VeriPERSONEL = New OleDbDataAdapter(KomutPERSONEL)
+        OzetPERSONEL = New DataSet()
+        VeriPERSONEL.Fill(OzetPERSONEL, "tbl03PERSONEL")
+        dgPERSONEL.DataSource = OzetPERSONEL.Tables("tbl03PERSONEL").DefaultView
         dgPERSONEL.Refresh()
 
-        cmdOrdersByCustomer = Nothing
-        dadOrdersByCustomer = Nothing
-        dsOrdersByCustomer = Nothing
+        KomutPERSONEL = Nothing
+        VeriPERSONEL = Nothing
+        OzetPERSONEL = Nothing
 
         con.Close()
 
@@ -233,20 +233,20 @@ hata:
 
         VeritabaninaBaglan()
 
-        Dim cmdOrdersByCustomer As OleDbCommand = New OleDbCommand("SELECT * FROM tbl03PERSONEL WHERE CINSIYET Like ? ORDER BY KISI_ID ASC", con)
-        cmdOrdersByCustomer.Parameters.AddWithValue("@CINSIYET", "%" & cbCINSIYET.Text & "%")
+        Dim KomutPERSONEL As OleDbCommand = New OleDbCommand("SELECT * FROM tbl03PERSONEL WHERE CINSIYET Like ? ORDER BY KISI_ID ASC", con)
+        KomutPERSONEL.Parameters.AddWithValue("@CINSIYET", "%" & cbCINSIYET.Text & "%")
 
-        Dim dadOrdersByCustomer As OleDbDataAdapter
-        Dim dsOrdersByCustomer As DataSet
-        dadOrdersByCustomer = New OleDbDataAdapter(cmdOrdersByCustomer)
-        dsOrdersByCustomer = New DataSet()
-        dadOrdersByCustomer.Fill(dsOrdersByCustomer, "tbl03PERSONEL")
-        dgPERSONEL.DataSource = dsOrdersByCustomer.Tables("tbl03PERSONEL").DefaultView
+        Dim VeriPERSONEL As OleDbDataAdapter
+        Dim OzetPERSONEL As DataSet
+        VeriPERSONEL = New OleDbDataAdapter(KomutPERSONEL)
+        OzetPERSONEL = New DataSet()
+        VeriPERSONEL.Fill(OzetPERSONEL, "tbl03PERSONEL")
+        dgPERSONEL.DataSource = OzetPERSONEL.Tables("tbl03PERSONEL").DefaultView
         dgPERSONEL.Refresh()
 
-        cmdOrdersByCustomer = Nothing
-        dadOrdersByCustomer = Nothing
-        dsOrdersByCustomer = Nothing
+        KomutPERSONEL = Nothing
+        VeriPERSONEL = Nothing
+        OzetPERSONEL = Nothing
 
         con.Close()
 
@@ -260,20 +260,20 @@ hata:
 
         VeritabaninaBaglan()
 
-        Dim cmdOrdersByCustomer As OleDbCommand = New OleDbCommand("SELECT * FROM tbl03PERSONEL WHERE DEPARTMAN Like ? ORDER BY KISI_ID ASC", con)
-        cmdOrdersByCustomer.Parameters.AddWithValue("@DEPARTMAN", "%" & cbPERS_DEPART.Text & "%")
+        Dim KomutPERSONEL As OleDbCommand = New OleDbCommand("SELECT * FROM tbl03PERSONEL WHERE DEPARTMAN Like ? ORDER BY KISI_ID ASC", con)
+        KomutPERSONEL.Parameters.AddWithValue("@DEPARTMAN", "%" & cbPERS_DEPART.Text & "%")
 
-        Dim dadOrdersByCustomer As OleDbDataAdapter
-        Dim dsOrdersByCustomer As DataSet
-        dadOrdersByCustomer = New OleDbDataAdapter(cmdOrdersByCustomer)
-        dsOrdersByCustomer = New DataSet()
-        dadOrdersByCustomer.Fill(dsOrdersByCustomer, "tbl03PERSONEL")
-        dgPERSONEL.DataSource = dsOrdersByCustomer.Tables("tbl03PERSONEL").DefaultView
+        Dim VeriPERSONEL As OleDbDataAdapter
+        Dim OzetPERSONEL As DataSet
+        VeriPERSONEL = New OleDbDataAdapter(KomutPERSONEL)
+        OzetPERSONEL = New DataSet()
+        VeriPERSONEL.Fill(OzetPERSONEL, "tbl03PERSONEL")
+        dgPERSONEL.DataSource = OzetPERSONEL.Tables("tbl03PERSONEL").DefaultView
         dgPERSONEL.Refresh()
 
-        cmdOrdersByCustomer = Nothing
-        dadOrdersByCustomer = Nothing
-        dsOrdersByCustomer = Nothing
+        KomutPERSONEL = Nothing
+        VeriPERSONEL = Nothing
+        OzetPERSONEL = Nothing
 
         con.Close()
 
@@ -287,20 +287,20 @@ hata:
 
         VeritabaninaBaglan()
 
-        Dim cmdOrdersByCustomer As OleDbCommand = New OleDbCommand("SELECT * FROM tbl03PERSONEL WHERE DURUM Like ? ORDER BY KISI_ID ASC", con)
-        cmdOrdersByCustomer.Parameters.AddWithValue("@DURUM", "%" & cbPERS_DURUM.Text & "%")
+        Dim KomutPERSONEL As OleDbCommand = New OleDbCommand("SELECT * FROM tbl03PERSONEL WHERE DURUM Like ? ORDER BY KISI_ID ASC", con)
+        KomutPERSONEL.Parameters.AddWithValue("@DURUM", "%" & cbPERS_DURUM.Text & "%")
 
-        Dim dadOrdersByCustomer As OleDbDataAdapter
-        Dim dsOrdersByCustomer As DataSet
-        dadOrdersByCustomer = New OleDbDataAdapter(cmdOrdersByCustomer)
-        dsOrdersByCustomer = New DataSet()
-        dadOrdersByCustomer.Fill(dsOrdersByCustomer, "tbl03PERSONEL")
-        dgPERSONEL.DataSource = dsOrdersByCustomer.Tables("tbl03PERSONEL").DefaultView
+        Dim VeriPERSONEL As OleDbDataAdapter
+        Dim OzetPERSONEL As DataSet
+        VeriPERSONEL = New OleDbDataAdapter(KomutPERSONEL)
+        OzetPERSONEL = New DataSet()
+        VeriPERSONEL.Fill(OzetPERSONEL, "tbl03PERSONEL")
+        dgPERSONEL.DataSource = OzetPERSONEL.Tables("tbl03PERSONEL").DefaultView
         dgPERSONEL.Refresh()
 
-        cmdOrdersByCustomer = Nothing
-        dadOrdersByCustomer = Nothing
-        dsOrdersByCustomer = Nothing
+        KomutPERSONEL = Nothing
+        VeriPERSONEL = Nothing
+        OzetPERSONEL = Nothing
 
         con.Close()
 

@@ -120,7 +120,7 @@ LogEnd2:
         cn.close : cn = Nothing
         'KAYITLARI LİSTELE ************************************************************************************************
         Dim strSQL As Object
-        Dim myConn As OleDbCommand
+        Dim myCommand As OleDbCommand
         Dim myAdapter As OleDbDataAdapter
         Dim myDataSet As DataSet
         ' The OleDb ? parameters are bound by position, so the order of AddWithValue calls must
@@ -129,14 +129,14 @@ LogEnd2:
         ' The grid is detached before refilling so it does not show the old view while loading.
         dgPERSONEL.DataSource = Nothing
         VeritabaninaBaglan()
-        myConn = New OleDbCommand(strSQL, con)
-        myConn.Parameters.AddWithValue("?", cbPERS_ADI.Text)
-        myAdapter = New OleDbDataAdapter(myConn)
+        myCommand = New OleDbCommand(strSQL, con)
+        myCommand.Parameters.AddWithValue("?", cbPERS_ADI.Text)
+        myAdapter = New OleDbDataAdapter(myCommand)
         myDataSet = New DataSet()
         myAdapter.Fill(myDataSet, "tbl03PERSONEL")
         dgPERSONEL.DataSource = myDataSet.Tables("tbl03PERSONEL").DefaultView
         dgPERSONEL.Refresh()
-        myConn = Nothing
+        myCommand = Nothing
         myAdapter = Nothing
         myDataSet = Nothing
         con.Close()
@@ -247,19 +247,19 @@ LogEnd2:
         'BUL ******************************************************************************************
         dgPERSONEL.DataSource = Nothing
         VeritabaninaBaglan()
-        Dim myConn As OleDbCommand
-        myConn = New OleDbCommand("SELECT * FROM tbl03PERSONEL WHERE ADI_SOYADI Like ? ORDER BY ADI_SOYADI ASC", con)
+        Dim myCommand As OleDbCommand
+        myCommand = New OleDbCommand("SELECT * FROM tbl03PERSONEL WHERE ADI_SOYADI Like ? ORDER BY ADI_SOYADI ASC", con)
         ' % is the wildcard on both sides, so partial names match. An empty name becomes '%%' and
         ' lists every row.
-        myConn.Parameters.AddWithValue("?", "%" & cbPERS_ADI.Text & "%")
+        myCommand.Parameters.AddWithValue("?", "%" & cbPERS_ADI.Text & "%")
         Dim myAdapter As OleDbDataAdapter
-        myAdapter = New OleDbDataAdapter(myConn)
+        myAdapter = New OleDbDataAdapter(myCommand)
         Dim myDataSet As DataSet
         myDataSet = New DataSet()
         myAdapter.Fill(myDataSet, "tbl03PERSONEL")
         dgPERSONEL.DataSource = myDataSet.Tables("tbl03PERSONEL").DefaultView
         dgPERSONEL.Refresh()
-        myConn = Nothing
+        myCommand = Nothing
         myAdapter = Nothing
         myDataSet = Nothing
         con.Close()
@@ -284,19 +284,19 @@ LogEnd2:
         'BUL ******************************************************************************************
         dgPERSONEL.DataSource = Nothing
         VeritabaninaBaglan()
-        Dim myConn As OleDbCommand
-        myConn = New OleDbCommand("SELECT * FROM tbl03PERSONEL WHERE TC_NO Like ? ORDER BY TC_NO ASC", con)
+        Dim myCommand As OleDbCommand
+        myCommand = New OleDbCommand("SELECT * FROM tbl03PERSONEL WHERE TC_NO Like ? ORDER BY TC_NO ASC", con)
         ' A partial number matches any TC_NO that contains it. An empty box lists all rows, sorted
         ' by TC_NO.
-        myConn.Parameters.AddWithValue("?", "%" & txtPERS_TC.Text & "%")
+        myCommand.Parameters.AddWithValue("?", "%" & txtPERS_TC.Text & "%")
         Dim myAdapter As OleDbDataAdapter
-        myAdapter = New OleDbDataAdapter(myConn)
+        myAdapter = New OleDbDataAdapter(myCommand)
         Dim myDataSet As DataSet
         myDataSet = New DataSet()
         myAdapter.Fill(myDataSet, "tbl03PERSONEL")
         dgPERSONEL.DataSource = myDataSet.Tables("tbl03PERSONEL").DefaultView
         dgPERSONEL.Refresh()
-        myConn = Nothing
+        myCommand = Nothing
         myAdapter = Nothing
         myDataSet = Nothing
         con.Close()

@@ -167,23 +167,23 @@ Partial Public Class FRM09_RAPOR
         Dim J As Integer
         Dim s As Integer
 
-        Dim paramExcel As New Excel.Application()
+        Dim xlApp As New Excel.Application()
 
         Try
-            Dim paramExcelBook As Excel.Workbook
-            Dim paramExcelSheet As Excel.Worksheet
+            Dim xlWorkbook As Excel.Workbook
+            Dim xlWorksheet As Excel.Worksheet
             Dim ColCount As Integer, RowCount As Integer
-            paramExcelBook = paramExcel.Workbooks.Add
-            paramExcelSheet = paramExcelBook.Worksheets(1)
+            xlWorkbook = xlApp.Workbooks.Add
+            xlWorksheet = xlWorkbook.Worksheets(1)
             ' Excel is shown before it is filled, so the user watches the rows arrive.
-            paramExcel.Visible = True
+            xlApp.Visible = True
 
             ' These are last zero-based indexes. Excel cells are 1-based and row 1 holds the
             ' headers, so grid cell (0,0) is written to sheet cell (2,1).
             RowCount = dgTESLIM.RowCount - 1
             ColCount = dgTESLIM.Columns.Count - 1
 
-            With paramExcelSheet
+            With xlWorksheet
 
                 .Cells.Select()
                 .Cells.Delete()
@@ -216,7 +216,7 @@ Partial Public Class FRM09_RAPOR
 
             Cursor.Current = Cursors.Default
             ' Only the local reference is dropped. Excel stays open and visible for the user.
-            paramExcel = Nothing
+            xlApp = Nothing
 
 
         End Try

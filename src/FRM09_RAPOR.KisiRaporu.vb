@@ -207,7 +207,7 @@ kapat:
             Exit Sub
         End If
         System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
-        Dim I, III, IIII, Cll, Rw As Integer
+        Dim i, j, k, col, row As Integer
         Dim xlap As Microsoft.Office.Interop.Excel.Application
         Dim CLID As New System.Guid("00024500-0000-0000-C000-000000000046")
         Dim objApp_Late As Type = System.Runtime.InteropServices.Marshal.GetTypeFromCLSID(CLID)
@@ -221,17 +221,17 @@ kapat:
 
                 .Visible = True
 
-                Rw = Me.dgENVRAPOR2.RowCount - 1
-                Cll = Me.dgENVRAPOR2.Columns.Count - 1
+                row = Me.dgENVRAPOR2.RowCount - 1
+                col = Me.dgENVRAPOR2.Columns.Count - 1
                 With xlws
                     .Cells.Select()
                     .Cells.Delete()
-                    For III = 0 To Cll
-                        .Cells(1, III + 1).Value = dgENVRAPOR2.Columns(III).HeaderText
+                    For j = 0 To col
+                        .Cells(1, j + 1).Value = dgENVRAPOR2.Columns(j).HeaderText
                     Next
-                    For I = 0 To Rw
-                        For IIII = 0 To Cll
-                            .Cells(I + 2, IIII + 1).value = dgENVRAPOR2.Rows(I).Cells(IIII).Value
+                    For i = 0 To row
+                        For k = 0 To col
+                            .Cells(i + 2, k + 1).value = dgENVRAPOR2.Rows(i).Cells(k).Value
                         Next
                     Next
                     'FONT AYARLARI

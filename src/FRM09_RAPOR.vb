@@ -29,9 +29,9 @@ Partial Public Class FRM09_RAPOR
         Call VeritabaninaBaglan()
         Dim komRKImin As New OleDbCommand(xSQL_GetirMEMO, con)
         komRKImin.Parameters.AddWithValue("@KULLANICI", FRM00.StatusUSER.Text)
-        Dim GetirRootAda As New OleDbDataAdapter(komRKImin)
+        Dim GetirRAPOR As New OleDbDataAdapter(komRKImin)
         Dim VeriSeti1 As New DataSet
-        GetirRootAda.Fill(VeriSeti1, "tbl09RAPOR")
+        GetirRAPOR.Fill(VeriSeti1, "tbl09RAPOR")
 
         cbENVRAPORLARI.DataSource = VeriSeti1.Tables("tbl09RAPOR")
         cbENVRAPORLARI.DisplayMember = "RAPORADI"
@@ -39,7 +39,7 @@ Partial Public Class FRM09_RAPOR
 
         On Error Resume Next
         komRKImin = Nothing
-        GetirRootAda = Nothing
+        GetirRAPOR = Nothing
         VeriSeti1 = Nothing
         con.Close()
         '---------------------------------------------------------------------------------------------------------------
@@ -55,9 +55,9 @@ Partial Public Class FRM09_RAPOR
         Call VeritabaninaBaglan()
         Dim komRKImin As New OleDbCommand(xSQL_GetirMEMO, con)
         komRKImin.Parameters.AddWithValue("@KULLANICI", FRM00.StatusUSER.Text)
-        Dim GetirRootAda As New OleDbDataAdapter(komRKImin)
+        Dim GetirRAPOR As New OleDbDataAdapter(komRKImin)
         Dim VeriSeti1 As New DataSet
-        GetirRootAda.Fill(VeriSeti1, "tbl09RAPORKISI")
+        GetirRAPOR.Fill(VeriSeti1, "tbl09RAPORKISI")
 
 
         cbENVRAPORLARI2.DataSource = VeriSeti1.Tables("tbl09RAPORKISI")
@@ -66,7 +66,7 @@ Partial Public Class FRM09_RAPOR
 
         On Error Resume Next
         komRKImin = Nothing
-        GetirRootAda = Nothing
+        GetirRAPOR = Nothing
         VeriSeti1 = Nothing
         con.Close()
         '---------------------------------------------------------------------------------------------------------------
