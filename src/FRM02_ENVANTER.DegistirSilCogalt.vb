@@ -177,9 +177,7 @@ tamam:
     End Sub
     Private Sub txtARA_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtARA.KeyPress
         '//////////////////////////////////////////////////////////////////////////////////////////////////////////enterHARFİ
-        Const EnterHARFI = 13
-        ' 13 is the carriage return produced by Enter.
-        If Asc(e.KeyChar) = EnterHARFI Then
+        If e.KeyChar = ControlChars.Cr Then
             cmdARAA.PerformClick()
         End If
     End Sub

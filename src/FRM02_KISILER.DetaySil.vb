@@ -68,8 +68,8 @@ Partial Public Class FRM02_KISILER
     End Sub
 
     Private Sub cbPERS_ADI_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cbPERS_ADI.KeyPress
-        ' 13 is the Enter key, so the search runs only when Enter is pressed.
-        If Asc(e.KeyChar) = 13 Then
+        ' The search runs only when Enter is pressed.
+        If e.KeyChar = ControlChars.Cr Then
             dgPERSONEL.DataSource = Nothing
             VeritabaninaBaglan()
 

@@ -183,7 +183,7 @@ Public Class FRM99_YETKI
         rs.open(sq, cn, 1)
 
         If rs.recordcount > 0 Then
-            MsgBox("Bu Kullanıcı zaten kayıtlıdır! Farklı bir isim yazıp tekrar deneyin." + Chr(13) + Chr(10) + "Yetki ayarları için Değiştir menüsünü kullanın.", MsgBoxStyle.Exclamation, "Kayıt ekleme işlemi yapılamaz!")
+            MsgBox("Bu Kullanıcı zaten kayıtlıdır! Farklı bir isim yazıp tekrar deneyin." + vbCrLf + "Yetki ayarları için Değiştir menüsünü kullanın.", MsgBoxStyle.Exclamation, "Kayıt ekleme işlemi yapılamaz!")
             On Error Resume Next
 
             rs.close()
@@ -196,7 +196,7 @@ Public Class FRM99_YETKI
             Replace(txtSIFRE.Text, "'", "`") + "')"
         rs.Open(YETKIEKLE, cn)
 
-        MsgBox("Kayıt eklendi." + Chr(13) + Chr(10) + "Lütfen kullancıyı seçip, yetki ayarlarını yapınız.", MsgBoxStyle.Information, "İşlem tamam.")
+        MsgBox("Kayıt eklendi." + vbCrLf + "Lütfen kullancıyı seçip, yetki ayarlarını yapınız.", MsgBoxStyle.Information, "İşlem tamam.")
 
         GoTo Yetki_Hatagec
 Yetki_Hatavar:
