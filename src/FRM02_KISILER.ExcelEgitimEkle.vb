@@ -1,7 +1,4 @@
-Imports System.Runtime.InteropServices.Marshal
 Imports Excel = Microsoft.Office.Interop.Excel
-Imports System.Text.ASCIIEncoding
-Imports System.Security.Cryptography
 Imports System.Data.OleDb
 Partial Public Class FRM02_KISILER
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,3 @@
-Imports System.Drawing.Printing
 Imports System.Data.OleDb
 Partial Public Class FRM02_KISILER
     Inherits System.Windows.Forms.Form

@@ -1,7 +1,3 @@
-Imports System.Data
-Imports System.Data.SqlClient
-Imports Microsoft.Office.Interop
-
 Partial Public Class FRM09_RAPOR
     Inherits System.Windows.Forms.Form
 
